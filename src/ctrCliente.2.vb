@@ -11,6 +11,8 @@ Partial Public Class ctrCliente
 #Region "Declaraciones"
     ''' <summary>
     ''' Neither service proxy is created here. Both stay Nothing until the host assigns them.
+    ''' Both service proxies are Nothing until assigned. Any call made before that throws a
+    ''' NullReferenceException.
     ''' </summary>
     Public Property ws As wsFactura.wsFactura
     Public Property wsUG As tordaRo.Service1
@@ -97,6 +99,9 @@ Partial Public Class ctrCliente
     End Property
 
     Private _HabilitaPrincipal As Boolean
+    ''' <summary>
+    ''' Permiso para habilitar los controles de Cliente
+    ''' </summary>
     Public Property HabilitaPrincipal() As Boolean
         Get
             Return _HabilitaPrincipal
@@ -107,6 +112,9 @@ Partial Public Class ctrCliente
     End Property
 
     Private _HabilitaDatosPersonales As Boolean
+    ''' <summary>
+    ''' Permiso para habilitar los controles de Datos Personales
+    ''' </summary>
     Public Property HabilitaDatosPersonales() As Boolean
         Get
             Return _HabilitaDatosPersonales
@@ -117,6 +125,9 @@ Partial Public Class ctrCliente
     End Property
 
     Private _HabilitaDatosContacto As Boolean
+    ''' <summary>
+    ''' Permiso para habilitar los controles de Datos de contacto
+    ''' </summary>
     Public Property HabilitaDatosContacto() As Boolean
         Get
             Return _HabilitaDatosContacto
@@ -127,6 +138,9 @@ Partial Public Class ctrCliente
     End Property
 
     Private _HabilitaDatosDireccion As Boolean
+    ''' <summary>
+    ''' Permiso para habilitar los controles de Datos de Dirección
+    ''' </summary>
     Public Property HabilitaDatosDireccion() As Boolean
         Get
             Return _HabilitaDatosDireccion
@@ -137,6 +151,9 @@ Partial Public Class ctrCliente
     End Property
 
     Private _HabilitaDatosApoderado As Boolean
+    ''' <summary>
+    ''' Permiso para habilitar los controles de Apoderado
+    ''' </summary>
     Public Property HabilitaDatosApoderado() As Boolean
         Get
             Return _HabilitaDatosApoderado
@@ -147,6 +164,9 @@ Partial Public Class ctrCliente
     End Property
 
     Private _HabilitaDatosEstacion As Boolean
+    ''' <summary>
+    ''' Permiso para habilitar los controles de Estaciones
+    ''' </summary>
     Public Property HabilitaDatosEstacion() As Boolean
         Get
             Return _HabilitaDatosEstacion
@@ -160,6 +180,8 @@ Partial Public Class ctrCliente
     ''' <summary>
     ''' These catalog tables come from the host and start as Nothing. The setter keeps the same
     ''' DataTable reference, so changes made by either side show up in both.
+    ''' The lookup tables start as Nothing. Binding a combo box to one before it is loaded leaves
+    ''' that list empty.
     ''' </summary>
     Private _dtActividades As DataTable
     Public Property dtActividades() As DataTable

@@ -531,9 +531,9 @@ Partial Public Class ctrCliente
                 ' Any failure counts as "not found": a service error, an empty table, or a missing
                 ' Resultado column. The catch then stores "<typed key>|No Existe".
                 Dim Resultado As String = CType(Me.ParentForm, frmPrincipal).Convertir_A_Datatable(wsUG.ConsultasEmpresas(Me.txtCveEstacion_CL.Text, tordaRo.Tipo_Busqueda.Clave)).Rows(0).Item("Resultado").ToString()
-                Me.Resultado_Datagrid(1) = Resultado
+                Me.EmpresaSeleccionada(1) = Resultado
             Catch ex As Exception
-                Me.Resultado_Datagrid(1) = Me.txtCveEstacion_CL.Text & "|No Existe"
+                Me.EmpresaSeleccionada(1) = Me.txtCveEstacion_CL.Text & "|No Existe"
             End Try
         End If
     End Sub
@@ -541,9 +541,9 @@ Partial Public Class ctrCliente
         If e.KeyData = Keys.Enter Then
             Try
                 Dim Resultado As String = CType(Me.ParentForm, frmPrincipal).Convertir_A_Datatable(wsUG.ConsultasEmpresas(Me.txtCveEstacionBase_CL.Text, tordaRo.Tipo_Busqueda.Clave)).Rows(0).Item("Resultado").ToString()
-                Me.Resultado_Datagrid(2) = Resultado
+                Me.EmpresaSeleccionada(2) = Resultado
             Catch ex As Exception
-                Me.Resultado_Datagrid(2) = Me.txtCveEstacionBase_CL.Text & "|No Existe"
+                Me.EmpresaSeleccionada(2) = Me.txtCveEstacionBase_CL.Text & "|No Existe"
             End Try
         End If
     End Sub

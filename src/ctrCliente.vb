@@ -87,12 +87,8 @@ Partial Public Class ctrCliente
 #End Region
 
 #Region "WebServices"
-    ''' <summary>
     ''' Both service proxies are Nothing until assigned. Any call made before that throws a
     ''' NullReferenceException.
-    ''' </summary>
-    Private Property ws As wsFactura.wsFactura
-    Private Property wsUG As Service1
 #End Region
 
 #Region "Variables"
@@ -125,50 +121,6 @@ Partial Public Class ctrCliente
 #Region "Donde se utiliza"
 
 
-    ''' <summary>
-    ''' These auto-implemented Boolean properties start as False. Every permission is therefore
-    ''' denied until the host sets it.
-    ''' </summary>
-    Public Property PermisoAgregarCliente As Boolean
-
-    Public Property PermisoBuscarCliente As Boolean
-
-    Public Property PermisoBorrarCliente As Boolean
-
-    Public Property PermisoAutorizarCliente As Boolean
-
-    Public Property PermisoEditarCliente As Boolean
-
-    ''' <summary>
-    ''' Permiso para habilitar los controles de Cliente
-    ''' </summary>
-    Public Property HabilitaPrincipal As Boolean
-
-    ''' <summary>
-    ''' Permiso para habilitar los controles de Datos Personales
-    ''' </summary>
-    Public Property HabilitaDatosPersonales As Boolean
-
-    ''' <summary>
-    ''' Permiso para habilitar los controles de Datos de contacto
-    ''' </summary>
-    Public Property HabilitaDatosContacto As Boolean
-
-    ''' <summary>
-    ''' Permiso para habilitar los controles de Datos de Dirección
-    ''' </summary>
-    Public Property HabilitaDatosDireccion As Boolean
-
-    ''' <summary>
-    ''' Permiso para habilitar los controles de Apoderado
-    ''' </summary>
-    Public Property HabilitaDatosApoderado As Boolean
-
-    ''' <summary>
-    ''' Permiso para habilitar los controles de Estaciones
-    ''' </summary>
-    Public Property HabilitaDatosEstacion As Boolean
-
 #End Region
 
 #End Region
@@ -176,14 +128,8 @@ Partial Public Class ctrCliente
 #Region "Propiedades"
 #Region "Arrays Combos"
 
-    ''' <summary>
     ''' The lookup tables start as Nothing. Binding a combo box to one before it is loaded leaves
     ''' that list empty.
-    ''' </summary>
-    Private Property dtActividades As DataTable
-    Private Property dtGiros As DataTable
-    Private Property dtTiposIdentificacion As DataTable
-    Private Property dtPaises As DataTable
 
     Private dtTipoCorreos As DataTable
 

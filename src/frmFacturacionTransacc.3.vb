@@ -83,4 +83,7 @@ Partial Public Class frmFacturacionTransacc
         ' Closing msg returns control from ShowDialog in Button1_Click.
         msg.Cerrar()
     End Sub
+
+    Public Sub VerificaDataGrid()
+    End Sub
 End Class

@@ -88,6 +88,69 @@ Partial Public Class frmPrincipal
 
     End Sub
 
+    ''' <summary>
+    ''' Raised by the template once the user is signed in: the screens get their services and
+    ''' catalogs, are registered at their option indexes and the first granted one opens.
+    ''' </summary>
+    Private Sub frmPrincipal_Inicio()
+        ObtienePermisos()
+        Dim letra = ws.ObtenLetraUsuario(Usuario)
+        LetraFolio = letra.strLetraFolio
+        BitTodasLetras = letra.bitTodasLetras
+
+        Saldos.ws = ws
+        PolizasAfiliados.ws = ws
+        Dim estacion = ws.ObtenEstaciones(LetraFolio, False)(0)
+        PolizasAfiliados.Estacion = estacion.Reg
+        PolizasAfiliados.NombreEstacion = estacion.Nombre_C
+        With DatosClientes
+            .ws = wsf
+            .wsUG = ws
+            .dtTiposIdentificacion = dtTiposIdentificacion
+            .dtActividades = dtActividadesEconomicas
+            .dtGiros = dtGiros
+            .dtPaises = dtPaises
+            .Usuario = Usuario
+            .PermisoAgregarCliente = PantallaClientes
+            .PermisoBuscarCliente = PantallaClientes
+            .PermisoBorrarCliente = PantallaClientes
+            .PermisoAutorizarCliente = PantallaClientes
+            .PermisoEditarCliente = PantallaClientes
+            .HabilitaPrincipal = PantallaClientes
+            .HabilitaDatosPersonales = PantallaClientes
+            .HabilitaDatosContacto = PantallaClientes
+            .HabilitaDatosDireccion = PantallaClientes
+            .HabilitaDatosApoderado = PantallaClientes
+            .HabilitaDatosEstacion = PantallaClientes
+        End With
+        CatGruposMayores.ws = ws
+        CatGruposFact.ws = ws
+        CatLayouts.ws = ws
+        ExtractorFacturas.ws = ws
+        ReporteFacturas.ws = ws
+        Facturacion.Usuario = Usuario
+        AddHandler Saldos.ImprimirRecibo, AddressOf Imprime
+        AddHandler Saldos.EnviaCorreo, AddressOf EnviaCorreo
+        AddHandler Saldos.Mensaje, AddressOf MuestraMensaje
+        Saldos.Inicio()
+        DatosClientes.Inicio()
+
+        AgregarOpcion("Saldos", Saldos, My.Resources.deposit, PantallaSaldos)
+        AgregarOpcion("Reportes", ReporteRecibos, My.Resources.reportesel, PantallaReporte)
+        AgregarOpcion("Poliza", PolizasAfiliados, My.Resources.report, PantallaPoliza)
+        AgregarOpcion("Clientes", DatosClientes, My.Resources.group1, PantallaClientes)
+        AgregarOpcion("Reimpresion", SaldosReimpresion, My.Resources.REPORTE_SELECT, PantallaReimpresion)
+        AgregarOpcion("Grupos Mayores", CatGruposMayores, My.Resources.catalogo1_select, PantallaCatGposMayores)
+        AgregarOpcion("Grupos de Facturacion", CatGruposFact, My.Resources.catalogo1_select, PantallaCatGpoFact)
+        AgregarOpcion("Layouts", CatLayouts, My.Resources.lay_out, PantallaCatLayout)
+        AgregarOpcion("Facturacion", FacturacionTransacc, My.Resources.factura_select, PantallaFact)
+        AgregarOpcion("Vista previa", Facturacion, My.Resources.factura16_select, False)
+        AgregarOpcion("Extractor", ExtractorFacturas, My.Resources.descargar, PantallaExtractor)
+        AgregarOpcion("Facturas", ReporteFacturas, My.Resources.PDF_SELECT, PantallaFacturasRealizadas)
+        Dim selecciones() As Boolean = {SeleccionSaldos, SeleccionReporte, SeleccionPoliza, SeleccionClientes, SeleccionReimpresion, SeleccionCatGposMayores, SeleccionCatGpoFact, SeleccionCatLayout, SeleccionFacturacion, False, SeleccionExtractor, SeleccionPanatallaFacturasRealizadas}
+        If Array.IndexOf(selecciones, True) >= 0 Then SeleccionaOpcion(Array.IndexOf(selecciones, True))
+    End Sub
+
 #Region "Busquedas"
     ''' <summary>
     ''' Runs on a worker thread. It reads the _Texto, _Tipo and _BuscaEmpresa values set on the UI
@@ -580,7 +643,7 @@ Partial Public Class frmPrincipal
         busqueda.Columna_Esconder = "Resultado"
         busqueda.Campo_Retorno = "Resultado"
         If busqueda.ShowDialog = Windows.Forms.DialogResult.OK Then
-            DatosClientes.Empresa(NoEmpresa) = busqueda.Valor
+            DatosClientes.EmpresaSeleccionada(NoEmpresa) = busqueda.Valor
         End If
     End Sub
 

@@ -1,0 +1,9 @@
+Public Class ctrReportes
+    Inherits UserControl
+
+    Public Sub Generar()
+    End Sub
+
+    Public Sub Exportar()
+    End Sub
+End Class

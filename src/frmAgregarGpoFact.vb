@@ -1,0 +1,5 @@
+Public Class frmAgregarGpoFact
+    Inherits Form
+
+    Public Property ws As tordaRo.Service1
+End Class

@@ -516,7 +516,7 @@ Partial Public Class ctrCliente
 
     Private Sub btnEstacion_CL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEstacion_CL.Click
         ' 1 marks the station field and 2 the base station field, the same indexes used with
-        ' Resultado_Datagrid.
+        ' EmpresaSeleccionada.
         RaiseEvent BuscarEmpresa(1)
     End Sub
 

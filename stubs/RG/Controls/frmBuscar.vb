@@ -127,6 +127,17 @@ Namespace Controls
             EsconderColumna()
         End Sub
 
+        ''' <summary>
+        ''' Enter on the grid picks the row before the grid can move to the next one.
+        ''' </summary>
+        Protected Overrides Function ProcessCmdKey(ByRef msg As Message, ByVal keyData As Keys) As Boolean
+            If keyData = Keys.Enter AndAlso dgvDatos.ContainsFocus Then
+                Aceptar()
+                Return True
+            End If
+            Return MyBase.ProcessCmdKey(msg, keyData)
+        End Function
+
         Private Sub frmBuscar_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles Me.KeyDown
             If e.KeyCode = Keys.Escape Then
                 Me.DialogResult = DialogResult.Cancel

@@ -1,0 +1,89 @@
+Imports LorsaNix
+
+''' <summary>The Clientes screen (option 3, ctrCliente; jobs C1-C11, P4, P5) through frmPrincipal, against the stub server.</summary>
+<Collection("Programa")>
+Public Class ClientesTests
+
+    Private frm As frmPrincipal
+    Private ctr As ctrCliente
+
+    ''' <summary>Opens the program on option 3.</summary>
+    Private Sub Abre()
+        frm = UI.Principal()
+        UI.Ejecuta(Sub() frm.SeleccionaOpcion(3))
+        ctr = CType(UI.Campo(frm, "DatosClientes"), ctrCliente)
+    End Sub
+
+    Private Function Txt(nombre As String) As Control
+        Return UI.Ejecuta(Function() UI.Control(Of Control)(ctr, nombre))
+    End Function
+
+    ''' <summary>Types into the controls (name, text pairs); each then loses focus, as when the user moves on.</summary>
+    Private Sub Teclea(ParamArray pares() As String)
+        UI.Ejecuta(Sub()
+                       For i = 0 To pares.Length - 1 Step 2
+                           Dim c = UI.Control(Of Control)(ctr, pares(i))
+                           c.Text = pares(i + 1)
+                           UI.Llama(c, "OnValidating", New ComponentModel.CancelEventArgs())
+                           UI.Llama(c, "OnValidated", EventArgs.Empty)
+                       Next
+                   End Sub)
+    End Sub
+
+    ''' <summary>Presses a key in the control (its KeyDown handler).</summary>
+    Private Sub Tecla(nombre As String, k As Keys)
+        UI.Ejecuta(Sub() UI.Llama(UI.Control(Of Control)(ctr, nombre), "OnKeyDown", New KeyEventArgs(k)))
+    End Sub
+
+    Private Sub AgregaCorreo(correo As String, tipo As Integer)
+        UI.Ejecuta(Sub()
+                       Dim g = UI.Control(Of DataGridView)(ctr, "dgCorreos")
+                       Dim r = g.Rows(g.Rows.Add())
+                       r.Cells("Correo").Value = correo
+                       r.Cells("Tipo").Value = tipo
+                   End Sub)
+    End Sub
+
+    Private Function Linea() As String
+        Return UI.Ejecuta(Function() UI.Control(Of Label)(frm, "lblMensaje").Text)
+    End Function
+
+    Private Sub LlenaFisica(rfc As String)
+        Teclea("txtRFC_CL", rfc, "txtNombre_CL", "JUAN", "txtApPaterno_cl", "GOMEZ", "txtApMaterno_cl", "PEREZ",
+               "txtCurp_CL", "GOPJ800101HNLMRN09", "txtAutoridad_CL", "INE", "txtNumeroIdentificacion_CL", "123456",
+               "txtEmail_CL", "juan@correo.local", "txtCalle_CL", "HIDALGO", "txtNoExt_CL", "12", "txtColonia_CL", "CENTRO",
+               "txtCodigoPostal_CL", "64000", "txtCiudad_CL", "MONTERREY", "txtEstado_CL", "NUEVO LEON",
+               "txtCveEstacion_CL", "1", "txtCuentaPago", "1234", "txtEjecutivo", "ANA")
+        UI.Ejecuta(Sub()
+                       CType(Txt("cmbTipoIdentificacion_CL"), ComboBox).SelectedIndex = 0
+                       CType(Txt("cmbPais_CL"), ComboBox).SelectedIndex = 0
+                       CType(Txt("cmbActividad_CL"), ComboBox).SelectedIndex = 0
+                       CType(Txt("cboBoxTipoPago"), ComboBox).SelectedIndex = 1
+                       CType(Txt("rbDebito"), RadioButton).Checked = True
+                   End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub C9_GuardaFisicaYLaLeeConSusCorreos()
+        Abre()
+        Try
+            System.IO.File.WriteAllText("/tmp/i5c-dbg.txt", AppDomain.CurrentDomain.SetupInformation.ConfigurationFile & "=" & If(Reflection.Assembly.GetEntryAssembly() Is Nothing, "null", Reflection.Assembly.GetEntryAssembly().Location) & "=" & System.Configuration.ConfigurationManager.OpenExeConfiguration(System.Configuration.ConfigurationUserLevel.None).FilePath & "=" & System.Configuration.ConfigurationManager.AppSettings("ServidorServicios") & vbLf & String.Join(",", UI.Ejecuta(Function() UI.Todos(frm).Select(Function(c) c.Name & ":" & c.GetType().Name).ToList())) & vbLf & String.Join(vbLf, UI.Errores) & vbLf & Linea())
+            UI.Boton(frm, "Nuevo")
+            LlenaFisica("GOPJ800101AB1")
+            AgregaCorreo("juan@correo.local", 1)
+            AgregaCorreo("saldo.juan@correo.local", 2)
+            UI.Boton(frm, "Guardar")
+            Dim m = System.Text.RegularExpressions.Regex.Match(Linea(), "^El cliente se ha guardado correctamente con la clave (\d+)$")
+            Assert.True(m.Success, Linea())
+            Teclea("txtClave", m.Groups(1).Value)
+            Tecla("txtClave", Keys.Enter)
+            Assert.Equal("GOMEZ", Txt("txtApPaterno_cl").Text)
+            Assert.Equal("ESTACION CENTRO", Txt("txtEstacion_CL").Text)
+            Dim correos = UI.Ejecuta(Function() UI.Control(Of DataGridView)(ctr, "dgCorreos").Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) r.Cells("Correo").Value & "/" & r.Cells("Tipo").Value).ToList())
+            Assert.Equal({"juan@correo.local/1", "saldo.juan@correo.local/2"}, correos)
+            Assert.Empty(UI.Errores)
+        Finally
+            UI.Cierra(frm)
+        End Try
+    End Sub
+End Class

@@ -95,6 +95,10 @@ Namespace Controls
 #End Region
 
 #Region "Eventos"
+        Private Sub frmBuscar_Shown(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Shown
+            txtFiltro.Focus()
+        End Sub
+
         Private Sub txtFiltro_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles txtFiltro.KeyDown
             If e.KeyCode = Keys.Enter Then
                 e.Handled = True

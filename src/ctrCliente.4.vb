@@ -210,7 +210,7 @@ Partial Public Class ctrCliente
         Me.txtNombre_CL.DataBindings.Add("Text", DatosCliente, "Nombre")
         Me.txtApPaterno_cl.DataBindings.Add("Text", DatosCliente, "Paterno")
         Me.txtApMaterno_cl.DataBindings.Add("Text", DatosCliente, "Materno")
-        Me.txtFechaNacimiento_CL.DataBindings.Add("Text", DatosAnexo, "strFechaNac")
+        Me.txtFechaNacimiento_CL.DataBindings.Add("Text", DatosAnexo, "strFechaNac", True, DataSourceUpdateMode.OnValidation, "")
         Me.txtCurp_CL.DataBindings.Add("Text", DatosAnexo, "strCurp")
         Me.cmbPais_CL.DataBindings.Add("SelectedValue", DatosAnexo, "strPais")
         Me.cmbActividad_CL.DataBindings.Add("SelectedValue", DatosAnexo, "strActividad")

@@ -5,6 +5,18 @@ Imports LorsaNix
 Public Class ClientesTests
 
     Private frm As frmPrincipal
+
+    ''' <summary>
+    ''' Under Mono the test domain's first proxy empties ConfigurationManager.AppSettings, where the
+    ''' template reads ServidorServicios and Usuario: make that happen once here and put the keys back.
+    ''' </summary>
+    Shared Sub New()
+        Dim ws As New tordaRo.Service1
+        Dim cfg = Configuration.ConfigurationManager.OpenExeConfiguration(Configuration.ConfigurationUserLevel.None)
+        For Each k In cfg.AppSettings.Settings.AllKeys
+            Configuration.ConfigurationManager.AppSettings(k) = cfg.AppSettings.Settings(k).Value
+        Next
+    End Sub
     Private ctr As ctrCliente
 
     ''' <summary>Opens the program on option 3.</summary>
@@ -45,7 +57,7 @@ Public Class ClientesTests
     End Sub
 
     Private Function Linea() As String
-        Return UI.Ejecuta(Function() UI.Control(Of Label)(frm, "lblMensaje").Text)
+        Return UI.Ejecuta(Function() CType(UI.Campo(frm, "lblMensaje"), Label).Text)
     End Function
 
     Private Sub LlenaFisica(rfc As String)
@@ -67,14 +79,13 @@ Public Class ClientesTests
     Public Sub C9_GuardaFisicaYLaLeeConSusCorreos()
         Abre()
         Try
-            System.IO.File.WriteAllText("/tmp/i5c-dbg.txt", AppDomain.CurrentDomain.SetupInformation.ConfigurationFile & "=" & If(Reflection.Assembly.GetEntryAssembly() Is Nothing, "null", Reflection.Assembly.GetEntryAssembly().Location) & "=" & System.Configuration.ConfigurationManager.OpenExeConfiguration(System.Configuration.ConfigurationUserLevel.None).FilePath & "=" & System.Configuration.ConfigurationManager.AppSettings("ServidorServicios") & vbLf & String.Join(",", UI.Ejecuta(Function() UI.Todos(frm).Select(Function(c) c.Name & ":" & c.GetType().Name).ToList())) & vbLf & String.Join(vbLf, UI.Errores) & vbLf & Linea())
             UI.Boton(frm, "Nuevo")
             LlenaFisica("GOPJ800101AB1")
             AgregaCorreo("juan@correo.local", 1)
             AgregaCorreo("saldo.juan@correo.local", 2)
             UI.Boton(frm, "Guardar")
             Dim m = System.Text.RegularExpressions.Regex.Match(Linea(), "^El cliente se ha guardado correctamente con la clave (\d+)$")
-            Assert.True(m.Success, Linea())
+            Assert.True(m.Success, Linea() & String.Join(vbLf, UI.Errores) & String.Join("/", UI.Mensajes))
             Teclea("txtClave", m.Groups(1).Value)
             Tecla("txtClave", Keys.Enter)
             Assert.Equal("GOMEZ", Txt("txtApPaterno_cl").Text)

@@ -156,6 +156,9 @@ Partial Public Class ctrCliente
         End If
 
         EmpresaSel = Me.txtCveEstacion_CL.Text
+        ' A station picked in the search dialog only fills the boxes, so the keys are taken from them.
+        DatosCliente.NoEmpr = EmpresaSel
+        DatosCliente.NoEmprBase = Val(Me.txtCveEstacionBase_CL.Text)
     End Sub
 
     ''' <summary>

@@ -60,6 +60,37 @@ Public Class ClientesTests
         Return UI.Ejecuta(Function() CType(UI.Campo(frm, "lblMensaje"), Label).Text)
     End Function
 
+    ''' <summary>Saves the screen and returns the new clave from the message line.</summary>
+    Private Function Guarda() As String
+        UI.Boton(frm, "Guardar")
+        Dim m = System.Text.RegularExpressions.Regex.Match(Linea(), "^El cliente se ha guardado correctamente con la clave (\d+)$")
+        Assert.True(m.Success, Linea())
+        Return m.Groups(1).Value
+    End Function
+
+    ''' <summary>Looks the customer up by clave and Enter (C2).</summary>
+    Private Sub Consulta(clave As String)
+        Teclea("txtClave", clave)
+        Tecla("txtClave", Keys.Enter)
+    End Sub
+
+    Private Function Correos() As List(Of String)
+        Return UI.Ejecuta(Function() UI.Control(Of DataGridView)(ctr, "dgCorreos").Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells("Correo").Value & "/" & r.Cells("Tipo").Value)).ToList())
+    End Function
+
+    ''' <summary>Drives the search dialog: filter index, text, Buscar, first row, Aceptar.</summary>
+    Private Sub BuscaEnDialogo(filtro As Integer, texto As String)
+        Dim b = UI.Dialogo(Of RG.Controls.frmBuscar)()
+        UI.Ejecuta(Sub()
+                       UI.Control(Of ComboBox)(b, "cboFiltros").SelectedIndex = filtro
+                       UI.Control(Of TextBox)(b, "txtFiltro").Text = texto
+                       UI.Control(Of Button)(b, "btnBuscar").PerformClick()
+                   End Sub)
+        UI.Espera(Function() UI.Control(Of DataGridView)(b, "dgvDatos").Rows.Count > 0)
+        UI.Ejecuta(Sub() UI.Control(Of Button)(b, "btnAceptar").PerformClick())
+        UI.Espera(Function() Not b.Visible)
+    End Sub
+
     Private Sub LlenaFisica(rfc As String)
         Teclea("txtRFC_CL", rfc, "txtNombre_CL", "JUAN", "txtApPaterno_cl", "GOMEZ", "txtApMaterno_cl", "PEREZ",
                "txtCurp_CL", "GOPJ800101HNLMRN09", "txtAutoridad_CL", "INE", "txtNumeroIdentificacion_CL", "123456",
@@ -76,23 +107,180 @@ Public Class ClientesTests
     End Sub
 
     <Fact>
-    Public Sub C9_GuardaFisicaYLaLeeConSusCorreos()
+    Public Sub C1_C4_C11_AbreNuevoEInicio()
+        Abre()
+        Try
+            Assert.Equal({"btnNuevo"}, UI.Ejecuta(Function() CType(UI.Campo(frm, "flpBotones"), Control).Controls.Cast(Of Control).Select(Function(c) c.Name).ToArray()))
+            Assert.True(Txt("txtClave").Enabled)
+            Assert.False(Txt("GpDatos").Enabled)
+            Assert.Equal(4, UI.Ejecuta(Function() CType(Txt("cboBoxTipoPago"), ComboBox).Items.Count))
+            Assert.Equal(3, UI.Ejecuta(Function() CType(Txt("cmbTipoIdentificacion_CL"), ComboBox).Items.Count))
+            Assert.Equal("GENERAL", UI.Ejecuta(Function() CType(UI.Control(Of DataGridView)(ctr, "dgCorreos").Columns("Tipo"), DataGridViewComboBoxColumn).DataSource.Rows(0)("Descripcion")))
+            UI.Boton(frm, "Nuevo")
+            Assert.True(CType(Txt("rbFisica"), RadioButton).Checked)
+            Assert.True(Txt("GpDatos").Enabled)
+            Assert.False(Txt("txtClave").Enabled)
+            Teclea("txtNombre_CL", "ALGUIEN")
+            UI.Boton(frm, "Inicio")
+            Assert.Equal("", Txt("txtNombre_CL").Text)
+            Assert.True(Txt("txtClave").Enabled)
+            Assert.NotNull(UI.Ejecuta(Function() CType(UI.Campo(frm, "flpBotones"), Control).Controls("btnNuevo")))
+        Finally
+            UI.Cierra(frm)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub C2_ClaveInexistente()
+        Abre()
+        Try
+            Consulta("99999")
+            Assert.Equal("El Cliente No Existe", Linea())
+        Finally
+            UI.Cierra(frm)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub C9_C2_GuardaFisicaYLaLeeConSusCorreos()
         Abre()
         Try
             UI.Boton(frm, "Nuevo")
             LlenaFisica("GOPJ800101AB1")
             AgregaCorreo("juan@correo.local", 1)
             AgregaCorreo("saldo.juan@correo.local", 2)
-            UI.Boton(frm, "Guardar")
-            Dim m = System.Text.RegularExpressions.Regex.Match(Linea(), "^El cliente se ha guardado correctamente con la clave (\d+)$")
-            Assert.True(m.Success, Linea() & String.Join(vbLf, UI.Errores) & String.Join("/", UI.Mensajes))
-            Teclea("txtClave", m.Groups(1).Value)
-            Tecla("txtClave", Keys.Enter)
+            Consulta(Guarda())
             Assert.Equal("GOMEZ", Txt("txtApPaterno_cl").Text)
             Assert.Equal("ESTACION CENTRO", Txt("txtEstacion_CL").Text)
-            Dim correos = UI.Ejecuta(Function() UI.Control(Of DataGridView)(ctr, "dgCorreos").Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) r.Cells("Correo").Value & "/" & r.Cells("Tipo").Value).ToList())
-            Assert.Equal({"juan@correo.local/1", "saldo.juan@correo.local/2"}, correos)
+            Assert.Equal({"juan@correo.local/1", "saldo.juan@correo.local/2"}, Correos())
             Assert.Empty(UI.Errores)
+        Finally
+            UI.Cierra(frm)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub C9_C6_GuardaMoralConRepresentante()
+        Abre()
+        Try
+            UI.Boton(frm, "Nuevo")
+            LlenaFisica("MOR010101AB1")
+            UI.Ejecuta(Sub() CType(Txt("rbMoral"), RadioButton).Checked = True)
+            Teclea("txtNombre_CL", "MORALES Y ASOCIADOS SA DE CV", "txtNombre_Apo", "ANA", "txtApP_apo", "LOPEZ", "txtApM_apo", "DIAZ",
+                   "txtCurp_apo", "LODA750505MNLPZN01", "txtNumID_apo", "987", "txtAut_apo", "INE")
+            UI.Ejecuta(Sub()
+                           CType(Txt("dtp_apo"), DateTimePicker).Value = New Date(1975, 5, 5)
+                           CType(Txt("cmbTipoIdentificacion_apo"), ComboBox).SelectedIndex = 1
+                       End Sub)
+            UI.Ejecuta(Sub() UI.Llama(Txt("txtRFC_apo"), "OnGotFocus", EventArgs.Empty))
+            Assert.StartsWith("LODA750505", Txt("txtRFC_apo").Text)
+            Teclea("txtRFC_apo", Txt("txtRFC_apo").Text)
+            AgregaCorreo("contacto@morales.local", 3)
+            Consulta(Guarda())
+            Assert.True(CType(Txt("rbMoral"), RadioButton).Checked)
+            Assert.Equal("MORALES Y ASOCIADOS SA DE CV", Txt("txtNombre_CL").Text)
+            Assert.Equal("ANA", Txt("txtNombre_Apo").Text)
+            Assert.StartsWith("LODA750505", Txt("txtRFC_apo").Text)
+            Assert.Equal({"contacto@morales.local/3"}, Correos())
+        Finally
+            UI.Cierra(frm)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub C5_RfcExistenteLlenaElNuevo()
+        Abre()
+        Try
+            UI.Boton(frm, "Nuevo")
+            Teclea("txtRFC_CL", "LRA050607CD2")
+            Tecla("txtRFC_CL", Keys.Enter)
+            Assert.Equal("LOGISTICA RAPIDA SA DE CV", Txt("txtNombre_CL").Text)
+            Assert.Equal("AV. JUAREZ", Txt("txtCalle_CL").Text)
+        Finally
+            UI.Cierra(frm)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub C7_EstacionPorNumero()
+        Abre()
+        Try
+            UI.Boton(frm, "Nuevo")
+            Teclea("txtCveEstacion_CL", "2")
+            Tecla("txtCveEstacion_CL", Keys.Enter)
+            Assert.Equal("ESTACION NORTE", Txt("txtEstacion_CL").Text)
+            Teclea("txtCveEstacionBase_CL", "77")
+            Tecla("txtCveEstacionBase_CL", Keys.Enter)
+            Assert.Equal("No Existe", Txt("txtEstacionBase_CL").Text)
+        Finally
+            UI.Cierra(frm)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub C8_P5_EstacionBuscadaSeGuarda()
+        Abre()
+        Try
+            UI.Boton(frm, "Nuevo")
+            LlenaFisica("GOPJ800101AB2")
+            AgregaCorreo("juan2@correo.local", 1)
+            UI.Lanza(Sub() UI.Llama(Txt("btnEstacion_CL"), "OnClick", EventArgs.Empty))
+            BuscaEnDialogo(2, "norte")
+            Assert.Equal("2", Txt("txtCveEstacion_CL").Text)
+            Assert.Equal("ESTACION NORTE", Txt("txtEstacion_CL").Text)
+            Consulta(Guarda())
+            Assert.Equal("ESTACION NORTE", Txt("txtEstacion_CL").Text)
+        Finally
+            UI.Cierra(frm)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub C3_P4_BuscaClientePorNombre()
+        Abre()
+        Try
+            UI.Lanza(Sub() UI.Llama(Txt("txtClave"), "OnKeyDown", New KeyEventArgs(Keys.F4)))
+            BuscaEnDialogo(2, "del valle")
+            Assert.Equal("501", Txt("txtClave").Text)
+            Assert.Equal("TRANSPORTES DEL VALLE SA DE CV", Txt("txtNombre_CL").Text)
+            Assert.NotNull(UI.Ejecuta(Function() CType(UI.Campo(frm, "flpBotones"), Control).Controls("btnGuardar")))
+        Finally
+            UI.Cierra(frm)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub C9_ErroresQueRevisaAntesDeGuardar()
+        Abre()
+        Try
+            UI.Boton(frm, "Nuevo")
+            LlenaFisica("GOPJ800101AB3")
+            UI.Boton(frm, "Guardar")
+            Assert.Equal("Debe Registrar por lo menos un Correo", Linea())
+            AgregaCorreo("juan(at)correo", 1)
+            UI.Boton(frm, "Guardar")
+            Assert.Equal("El correo juan(at)correo tiene Error Reviselo Por favor" & vbCrLf, Linea())
+            Teclea("txtCurp_CL", "XYZ")
+            UI.Boton(frm, "Guardar")
+            Assert.Equal("Por favor verifique los campos marcados con error", Linea())
+            Assert.NotEqual("", UI.Ejecuta(Function() CType(UI.Campo(UI.Campo(ctr, "Validador"), "_Marcas"), ErrorProvider).GetError(Txt("txtCurp_CL"))))
+            Assert.True(Txt("GpDatos").Enabled)
+        Finally
+            UI.Cierra(frm)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub C9_ErrorDelServidorConservaLaPantalla()
+        Abre()
+        Try
+            UI.Boton(frm, "Nuevo")
+            LlenaFisica("GOPJ800101AB4")
+            Teclea("txtCveEstacion_CL", "77")
+            AgregaCorreo("juan4@correo.local", 1)
+            UI.Boton(frm, "Guardar")
+            Assert.Equal("La estación 77 no existe", Linea())
+            Assert.Equal("JUAN", Txt("txtNombre_CL").Text)
         Finally
             UI.Cierra(frm)
         End Try

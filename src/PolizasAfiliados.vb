@@ -253,9 +253,9 @@ Public Class PolizasAfiliados
         Me.txtTotalDebe.Text = debe
         Me.txtTotalHaber.Text = haber
 
-        ' The totals are compared as text. Both come from Decimal with the same formatting, so
-        ' equal sums give equal text. ValidacionesGuardar uses the same comparison.
-        If Me.txtTotalDebe.Text <> Me.txtTotalHaber.Text Then
+        ' The totals are compared as amounts: a Decimal keeps its scale, so equal sums can show
+        ' as "1050" and "1050.00". ValidacionesGuardar uses the same comparison.
+        If CDec(Me.txtTotalDebe.Text) <> CDec(Me.txtTotalHaber.Text) Then
             Me.txtTotalDebe.ForeColor = Color.Firebrick
             Me.txtTotalHaber.ForeColor = Color.Firebrick
         Else
@@ -312,7 +312,7 @@ Public Class PolizasAfiliados
             RaiseEvent Mensaje("No hay informacion para guardar")
 
             Return False
-        ElseIf Me.txtTotalDebe.Text <> Me.txtTotalHaber.Text Then
+        ElseIf CDec(Me.txtTotalDebe.Text) <> CDec(Me.txtTotalHaber.Text) Then
             RaiseEvent Mensaje("La poliza no esta cuadrada por favor revise la informacion")
 
 
@@ -383,7 +383,7 @@ Public Class PolizasAfiliados
                     .intEstacion = ws.ObtenEstaciones(LetraFolio, False)(0).Reg
                     .intPeriodo = Me.datFecha.Value.Year
                     .intMes = Me.datFecha.Value.Month
-                    .intPartida = rows.Cells.Count
+                    .intPartida = rows.Index + 1
                     .strTipoPoliza = Trim(Me.cmbTipoPoliza.SelectedValue.ToString.Split("-")(1))
                     .strFolioPoliza = Me.datFecha.Value.Day
                     .strPoliza = Me.txtPoliza.Text
@@ -513,7 +513,7 @@ Public Class PolizasAfiliados
     Private Sub dgvTotales_CellMouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles dgvTotales.CellMouseDoubleClick
         If e.RowIndex >= 0 AndAlso Not Me.dgvTotales.Rows(e.RowIndex).ReadOnly Then
             If MsgBox("Seguro que desesa eliminar esta fila de la poliza", MsgBoxStyle.YesNo, "Quita Fila") = MsgBoxResult.Yes Then
-                dgvTotales.Rows.RemoveAt(e.RowIndex)
+                CType(dgvTotales.Rows(e.RowIndex).DataBoundItem, DataRowView).Delete()
             End If
         End If
 

@@ -513,6 +513,9 @@ Public Class PolizasAfiliados
     Private Sub dgvTotales_CellMouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles dgvTotales.CellMouseDoubleClick
         If e.RowIndex >= 0 AndAlso Not Me.dgvTotales.Rows(e.RowIndex).ReadOnly Then
             If MsgBox("Seguro que desesa eliminar esta fila de la poliza", MsgBoxStyle.YesNo, "Quita Fila") = MsgBoxResult.Yes Then
+                ' The row goes from the bound table, after leaving the cell being edited, so the
+                ' grid, the totals and Guardar all see it gone.
+                dgvTotales.CurrentCell = Nothing
                 CType(dgvTotales.Rows(e.RowIndex).DataBoundItem, DataRowView).Delete()
             End If
         End If

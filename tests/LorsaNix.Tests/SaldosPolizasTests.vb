@@ -290,8 +290,11 @@ Public Class SaldosPolizasTests
     End Sub
 
     Private Shared Sub DobleClic(dgv As DataGridView, fila As Integer)
-        ' A real double-click first makes the row current.
-        UI.Ejecuta(Sub() dgv.CurrentCell = dgv.Rows(fila).Cells("Cuenta"))
+        ' A real double-click first makes the cell current and edits it.
+        UI.Ejecuta(Sub()
+                       dgv.CurrentCell = dgv.Rows(fila).Cells("Cuenta")
+                       dgv.BeginEdit(True)
+                   End Sub)
         UI.Ejecuta(Sub() GetType(DataGridView).GetMethod("OnCellMouseDoubleClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(dgv,
                         {New DataGridViewCellMouseEventArgs(0, fila, 1, 1, New MouseEventArgs(MouseButtons.Left, 2, 1, 1, 0))}))
     End Sub
@@ -311,13 +314,13 @@ Public Class SaldosPolizasTests
             UI.Limpia()
             Cuenta(p, "99", "0", "0")
             Assert.Equal("Ingrese una clave válida", UI.UltimoMensaje())
-            Cuenta(p, "60", "10", "0")
             Cuenta(p, "10", haber, "0")
+            Cuenta(p, "60", "10", "0")
             Assert.Equal(5, Filas(dgv))
             DobleClic(dgv, 0)
             Assert.Equal(5, Filas(dgv))
             UI.Responde(DialogResult.Yes)
-            DobleClic(dgv, 3)
+            DobleClic(dgv, 4)
             Assert.Equal(4, Filas(dgv))
             Assert.Equal(Num(p, "txtTotalHaber"), Num(p, "txtTotalDebe"))
             Boton(frm, "Guardar")

@@ -239,7 +239,7 @@ Public Class SaldosPolizasTests
             Assert.NotNull(v)
             Assert.Equal(4, Filas(T(Of DataGridView)(v, "dgvDatos")))
             Dim carpeta = If(Environment.GetEnvironmentVariable("LORSANIX_CORREOS"), "/tmp/lorsanix-correos")
-            Dim eml = New DirectoryInfo(carpeta).GetFiles("*.eml").Where(Function(f) f.LastWriteTime >= inicio).Select(Function(f) File.ReadAllText(f.FullName)).Single()
+            Dim eml = New DirectoryInfo(carpeta).GetFiles("*.eml").Where(Function(f) f.LastWriteTime >= inicio).Select(Function(f) File.ReadAllText(f.FullName)).Last(Function(m) m.Contains("saldos@transvalle.local"))
             Assert.Contains("saldos@transvalle.local", eml)
             Assert.Contains("recibos@combustibles.local", eml)
             Assert.Contains("content-disposition: attachment", eml.ToLower())

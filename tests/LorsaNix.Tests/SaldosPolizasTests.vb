@@ -110,6 +110,7 @@ Public Class SaldosPolizasTests
         Escribe(T(Of TextBox)(b, "txtFiltro"), texto)
         UI.Espera(Function() T(Of DataGridView)(b, "dgvDatos").Rows.Count = 1)
         UI.Ejecuta(Sub() UI.Control(Of Button)(b, "btnAceptar").PerformClick())
+        UI.Espera(Function() Not b.Visible)
         Return b
     End Function
 

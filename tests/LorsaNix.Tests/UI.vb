@@ -1,3 +1,4 @@
+Imports System.Configuration
 Imports System.Reflection
 Imports System.Threading
 
@@ -14,8 +15,27 @@ Public Module UI
     ''' <summary>Exceptions that reached the message loop.</summary>
     Public ReadOnly Errores As New List(Of Exception)
 
+    ''' <summary>
+    ''' Under Mono the test domain's first proxy reloads the settings without LorsaNix.Tests.dll.config
+    ''' (src/app.config) and empties ConfigurationManager.AppSettings: the proxies the screens create
+    ''' would keep the compiled Url and the template would miss ServidorServicios. Make that happen
+    ''' once here, then give both that file's values, as LorsaNix.exe reads its own.
+    ''' </summary>
+    Private Sub Ajustes()
+        Dim primero As New LorsaNix.tordaRo.Service1
+        Dim archivo = ConfigurationManager.OpenExeConfiguration(ConfigurationUserLevel.None)
+        Dim ajustes = CType(GetType(LorsaNix.frmPrincipal).Assembly.GetType("LorsaNix.My.MySettings").GetProperty("Default", BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing), ApplicationSettingsBase)
+        For Each s As SettingElement In CType(archivo.GetSection("applicationSettings/LorsaNix.My.MySettings"), ClientSettingsSection).Settings
+            ajustes(s.Name) = s.Value.ValueXml.InnerText
+        Next
+        For Each k In archivo.AppSettings.Settings.AllKeys
+            ConfigurationManager.AppSettings(k) = archivo.AppSettings.Settings(k).Value
+        Next
+    End Sub
+
     Private Sub Arranca()
         If hilo IsNot Nothing Then Return
+        Ajustes()
         Dim listo As New ManualResetEvent(False)
         hilo = New Thread(Sub()
                               AddHandler Application.ThreadException, Sub(s, e)

@@ -24,10 +24,10 @@ Public Class GridPaginado
                 _Paginas = New List(Of DataView)
                 _DatosAPaginar = value
                 _DatosOriginal = _DatosAPaginar.Copy()
-                ' Set NumeroRegistrosXPagina first. The / operator divides as Double and the
-                ' Integer conversion rounds, so 151 rows at 20 give 7.55, rounded to 8. A zero
-                ' size throws OverflowException.
-                Dim npaginas As Integer = _DatosAPaginar.Rows.Count / NumeroRegistrosXPagina
+                ' Set NumeroRegistrosXPagina first. This is the index of the last page, so 151
+                ' rows at 20 give 7: pages 0 to 7, the last with 11 rows. A zero size throws
+                ' DivideByZeroException.
+                Dim npaginas As Integer = (_DatosAPaginar.Rows.Count - 1) \ NumeroRegistrosXPagina
                 _TotalPaginas = npaginas
 
                 ' Adds the column to the caller's own table. Assigning a table that already has

@@ -13,7 +13,7 @@ Public Class frmExtractor
     Dim segundo As Integer = 0
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
-        wsFact1.Url = "http://172.20.2.6/FacturacionServices/wsFacturacion.asmx"
+        wsFact1.Url = My.Settings.LorsaNix_wsFactura_wsFactura
         cboLetraFolio.Items.Add("A")
         cboLetraFolio.Items.Add("B")
         cboLetraFolio.SelectedIndex = 0

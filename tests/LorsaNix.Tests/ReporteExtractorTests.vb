@@ -8,7 +8,31 @@ Imports LorsaNix
 Public Class ReporteExtractorTests
 
 #Region "Ayudas"
-    Private Const Descargas As String = "C:\GalnodorSystem\Descargas\"
+    ''' <summary>
+    ''' Under Mono, in the test host, My.Settings keeps its defaults (frmDescargaLayouts and frmExtractor
+    ''' take their proxies' addresses from it) and the first proxy built empties
+    ''' ConfigurationManager.AppSettings (where the template reads ServidorServicios): build one here,
+    ''' then put the config file's values back in both.
+    ''' </summary>
+    Shared Sub New()
+        Dim ajustes As Object = Type.GetType("LorsaNix.My.MySettings, LorsaNix").GetProperty("Default").GetValue(Nothing)
+        Dim mapa As New Configuration.ExeConfigurationFileMap With {.ExeConfigFilename = AppDomain.CurrentDomain.SetupInformation.ConfigurationFile}
+        Dim cfg = Configuration.ConfigurationManager.OpenMappedExeConfiguration(mapa, Configuration.ConfigurationUserLevel.None)
+        Dim seccion = CType(cfg.GetSection("applicationSettings/LorsaNix.My.MySettings"), Configuration.ClientSettingsSection)
+        Dim primero As New tordaRo.Service1
+        For Each s As Configuration.SettingElement In seccion.Settings
+            ajustes(s.Name) = s.Value.ValueXml.InnerText
+        Next
+        For Each k In cfg.AppSettings.Settings.AllKeys
+            If Configuration.ConfigurationManager.AppSettings(k) <> cfg.AppSettings.Settings(k).Value Then Configuration.ConfigurationManager.AppSettings(k) = cfg.AppSettings.Settings(k).Value
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' The program's download folder C:\GalnodorSystem\Descargas\ as MONO_IOMAP=all maps its writes: a
+    ''' "C:" folder in the current directory (File.Exists and File.Delete do not map backslashes).
+    ''' </summary>
+    Private Shared ReadOnly Descargas As String = "C:\GalnodorSystem\Descargas\".Replace("\"c, IO.Path.DirectorySeparatorChar)
 
     Private Shared Function Pantalla(Of T As Form)(p As frmPrincipal, opcion As Integer, campo As String) As T
         UI.Ejecuta(Sub() p.SeleccionaOpcion(opcion))
@@ -209,7 +233,7 @@ Public Class ReporteExtractorTests
         Try
             Dim frm = Pantalla(Of frmReporteFacturas)(p, 11, "ReporteFacturas")
             Dim dgv = Lista(frm, 118, 118)
-            Dim ruta = Descargas & "Layouts\EMP010101AB1-A-118."
+            Dim ruta = IO.Path.Combine(Descargas, "Layouts", "EMP010101AB1-A-118.")
             For Each ext In {"txt", "xlsx"}
                 IO.File.Delete(ruta & ext)
                 UI.Lanza(Sub() Clic(dgv, 10, 0))

@@ -36,6 +36,7 @@ Public Class ctrCatGposMayores
     Private Sub dgvGruposMayores_CellClick(ByVal sender As System.Object, ByVal e As DataGridViewCellEventArgs) Handles dgvGruposMayores.CellContentClick
         Dim indiceFila As Integer = e.RowIndex
         Dim indiceColumna As Integer = e.ColumnIndex
+        If indiceFila < 0 Then Exit Sub
         Dim row As DataGridViewRow = dgvGruposMayores.Rows(indiceFila)
         Select Case indiceColumna
             ' Column indexes follow the Columns.AddRange order: 16 is the Editar button column and

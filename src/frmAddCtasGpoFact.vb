@@ -139,10 +139,10 @@ Public Class frmAddCtasGpoFact
             Dim selRow As DataGridViewRow
             selRow = dgvAnadirCuentas.Rows(ri)
             ' Cells(0) is the hidden ID_RelCtasGposFact column, which holds the relation id, not
-            ' the account number. This call is outside the Try, so its errors are not caught here.
-            result = ws.DesagruparCtaGpoFact(selRow.Cells(0).Value)
+            ' the account number.
 
             Try
+                result = ws.DesagruparCtaGpoFact(selRow.Cells(0).Value)
                 If result = 1 Then
                     MessageBox.Show("No es posible desagrupar una cuenta maestra.")
                     Return

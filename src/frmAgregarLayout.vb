@@ -1,5 +1,67 @@
+Imports Validaciones
+Imports LorsaNix.tordaRo
+''' <summary>
+''' Agrega un layout o reporte personalizado (AgregarLayouts); Tipo es el ID_Extension elegido.
+''' </summary>
 Public Class frmAgregarLayout
-    Inherits Form
 
-    Public Property ws As tordaRo.Service1
+    Public Property ws As Service1
+
+#Region "Atributos"
+    Private validador As New ctrValidador
+#End Region
+
+    Private Sub frmAgregarLayout_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        'Extensiones
+        Try
+            cboExtension.DataSource = ConvertToDataTable(ws.ObtieneExtensionesLayout)
+            cboExtension.DisplayMember = "Descripcion"
+            cboExtension.ValueMember = "ID_Extension"
+            cboExtension.SelectedIndex = -1
+        Catch ex As Exception
+            MessageBox.Show("Error al obtener las extensiones: " & ex.Message)
+        End Try
+
+        'Agregas control de validacion
+        validador.Modulo = "AddLayout"
+        validador.Validar_al_Final = False
+        validador.AgregarControl_a_Validar(txtNombre, "Nombre")
+    End Sub
+
+    Private Sub btnGuardar_Click(sender As Object, e As EventArgs) Handles btnGuardar.Click
+
+        validador.Validar_al_Final = True
+        validador.ValidarTodo()
+
+        If txtNombre.Text.Trim = "" Or txtProcedimiento.Text.Trim = "" Then
+            MessageBox.Show("Ingrese el nombre y el procedimiento almacenado del layout.")
+            Return
+        End If
+        If cboExtension.SelectedIndex < 0 Then
+            MessageBox.Show("Seleccione la extensión del layout.")
+            Return
+        End If
+        If validador.HayErrores Then
+            MessageBox.Show("El nombre del layout no es válido. Verifique por favor.")
+            Return
+        End If
+
+        Dim Layout As New PELRERA_ObtieneLayouts
+        With Layout
+            .Nombre = txtNombre.Text.Trim
+            .ProcedimientoSP = txtProcedimiento.Text.Trim
+            .Tipo = cboExtension.SelectedValue
+            .Extension = cboExtension.Text
+            .FechaAlta = Date.Now
+        End With
+
+        Try
+            ws.AgregarLayouts(Layout)
+            MessageBox.Show("Layout agregado correctamente.")
+            Me.DialogResult = Windows.Forms.DialogResult.OK
+        Catch ex As Exception
+            MessageBox.Show("Error al agregar el layout: " & ex.Message)
+        End Try
+
+    End Sub
 End Class

@@ -132,8 +132,6 @@ Partial Public Class frmPrincipal
         AddHandler Saldos.ImprimirRecibo, AddressOf Imprime
         AddHandler Saldos.EnviaCorreo, AddressOf EnviaCorreo
         AddHandler Saldos.Mensaje, AddressOf MuestraMensaje
-        Saldos.Inicio()
-        DatosClientes.Inicio()
 
         AgregarOpcion("Saldos", Saldos, My.Resources.deposit, PantallaSaldos)
         AgregarOpcion("Reportes", ReporteRecibos, My.Resources.reportesel, PantallaReporte)
@@ -147,6 +145,8 @@ Partial Public Class frmPrincipal
         AgregarOpcion("Vista previa", Facturacion, My.Resources.factura16_select, False)
         AgregarOpcion("Extractor", ExtractorFacturas, My.Resources.descargar, PantallaExtractor)
         AgregarOpcion("Facturas", ReporteFacturas, My.Resources.PDF_SELECT, PantallaFacturasRealizadas)
+        Saldos.Inicio()
+        DatosClientes.Inicio()
         Dim selecciones() As Boolean = {SeleccionSaldos, SeleccionReporte, SeleccionPoliza, SeleccionClientes, SeleccionReimpresion, SeleccionCatGposMayores, SeleccionCatGpoFact, SeleccionCatLayout, SeleccionFacturacion, False, SeleccionExtractor, SeleccionPanatallaFacturasRealizadas}
         If Array.IndexOf(selecciones, True) >= 0 Then SeleccionaOpcion(Array.IndexOf(selecciones, True))
     End Sub

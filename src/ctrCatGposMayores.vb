@@ -10,6 +10,11 @@ Public Class ctrCatGposMayores
     Private Sub ctrCatGposMayores_Load(sender As Object, e As EventArgs) Handles Me.Load
         ' Column 1 is Nombre; this overrides the designer width of 200.
         Me.dgvGruposMayores.Columns(1).Width = 150
+        ' Under Mono a click scrolls by display index, hidden columns included, so a button cell
+        ' could slide under the pointer; hidden columns go last (cell indexes stay the same).
+        For Each c In dgvGruposMayores.Columns.Cast(Of DataGridViewColumn).Where(Function(x) Not x.Visible).ToList()
+            c.DisplayIndex = dgvGruposMayores.Columns.Count - 1
+        Next
         Me.LlenarGrid()
     End Sub
 

@@ -9,6 +9,11 @@ Public Class ctrCatGruposFact
     ''' ws must be set before the control loads; otherwise the call fails and the grid stays empty.
     ''' </summary>
     Private Sub ctrCatGposFact_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        ' Under Mono a click scrolls by display index, hidden columns included, so a button cell
+        ' could slide under the pointer; hidden columns go last (cell indexes stay the same).
+        For Each c In dgvGruposFact.Columns.Cast(Of DataGridViewColumn).Where(Function(x) Not x.Visible).ToList()
+            c.DisplayIndex = dgvGruposFact.Columns.Count - 1
+        Next
         LlenarGrid()
     End Sub
 

@@ -2,6 +2,11 @@ Public Class ctrCatLayouts
     Public Property ws As tordaRo.Service1
 
     Private Sub ctrCatLayouts_Load(sender As Object, e As EventArgs) Handles Me.Load
+        ' Under Mono a click scrolls by display index, hidden columns included, so a button cell
+        ' could slide under the pointer; hidden columns go last (cell indexes stay the same).
+        For Each c In dgvLayouts.Columns.Cast(Of DataGridViewColumn).Where(Function(x) Not x.Visible).ToList()
+            c.DisplayIndex = dgvLayouts.Columns.Count - 1
+        Next
         LlenarGrid()
     End Sub
 

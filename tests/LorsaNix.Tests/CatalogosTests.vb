@@ -5,19 +5,6 @@ Imports LorsaNix
 Public Class CatalogosTests
 
 #Region "Ayudas"
-    ''' <summary>
-    ''' Under Mono the test host's first load of My.Settings (a Service1 field of frmPrincipal) empties
-    ''' ConfigurationManager.AppSettings, where the template reads ServidorServicios and Usuario: load it
-    ''' once here and put the keys of the config file back.
-    ''' </summary>
-    Shared Sub New()
-        Dim ws As New LorsaNix.tordaRo.Service1
-        Dim cfg = Configuration.ConfigurationManager.OpenExeConfiguration(Configuration.ConfigurationUserLevel.None)
-        For Each k In cfg.AppSettings.Settings.AllKeys
-            If Configuration.ConfigurationManager.AppSettings(k) <> cfg.AppSettings.Settings(k).Value Then Configuration.ConfigurationManager.AppSettings(k) = cfg.AppSettings.Settings(k).Value
-        Next
-    End Sub
-
     Private Shared Function Nombre(prefijo As String) As String
         Return prefijo & " " & (Date.Now.Ticks \ 10000 Mod 100000000).ToString()
     End Function

@@ -6,17 +6,6 @@ Public Class ClientesTests
 
     Private frm As frmPrincipal
 
-    ''' <summary>
-    ''' Under Mono the test domain's first proxy empties ConfigurationManager.AppSettings, where the
-    ''' template reads ServidorServicios and Usuario: make that happen once here and put the keys back.
-    ''' </summary>
-    Shared Sub New()
-        Dim ws As New tordaRo.Service1
-        Dim cfg = Configuration.ConfigurationManager.OpenExeConfiguration(Configuration.ConfigurationUserLevel.None)
-        For Each k In cfg.AppSettings.Settings.AllKeys
-            Configuration.ConfigurationManager.AppSettings(k) = cfg.AppSettings.Settings(k).Value
-        Next
-    End Sub
     Private ctr As ctrCliente
 
     ''' <summary>Opens the program on option 3.</summary>

@@ -24,7 +24,7 @@ Namespace Controls
         End Property
 
         ''' <summary>
-        ''' True hides the body and leaves only the header.
+        ''' True leaves only the header: the panel shrinks to it and clips the body.
         ''' </summary>
         Public Property Panel_Colapsado As Boolean
             Get
@@ -81,7 +81,6 @@ Namespace Controls
         End Sub
 
         Private Sub AjustarAltura()
-            pnlCuerpo.Visible = Not _Colapsado
             Dim alto As Integer = lblTitulo.Height
             If Not _Colapsado AndAlso _Contenido IsNot Nothing Then alto += _Contenido.Height
             Me.Height = alto

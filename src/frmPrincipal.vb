@@ -479,16 +479,16 @@ Partial Public Class frmPrincipal
 
     End Sub
 
-    Private Sub MetodoNuevo()
+    Private Sub MetodoNuevo() Handles SaldosReimpresion.Nuevo
         QuitarBotones()
     End Sub
-    Private Sub MetodoConsulta()
+    Private Sub MetodoConsulta() Handles SaldosReimpresion.Consulta
         QuitarBotones()
         AgregarBoton("Regresar")
         AgregarBoton("Reimprimir")
     End Sub
 
-    Private Sub MetodoConsultaCancelacion()
+    Private Sub MetodoConsultaCancelacion() Handles SaldosReimpresion.ConsultaCancelacion
         QuitarBotones()
         AgregarBoton("Regresar")
         AgregarBoton("Cancelar")
@@ -599,7 +599,7 @@ Partial Public Class frmPrincipal
     Private Sub MuestraMensaje(texto As String)
         Mensaje(texto)
     End Sub
-    Private Sub Imprime(datos As DataTable, Ruta As String)
+    Private Sub Imprime(datos As DataTable, Ruta As String) Handles SaldosReimpresion.ImprimirRecibo
         Imprimir(datos, Ruta)
     End Sub
 

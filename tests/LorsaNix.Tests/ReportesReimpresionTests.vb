@@ -1,7 +1,5 @@
 Imports LorsaNix
 Imports ClosedXML.Excel
-Imports System.Configuration
-Imports System.Reflection
 
 ''' <summary>
 ''' Jobs R (receipts report, ctrReportes, option 1) and B (look up, reprint and cancel a saved
@@ -9,24 +7,6 @@ Imports System.Reflection
 ''' </summary>
 <Collection("Programa")>
 Public Class ReportesReimpresionTests
-
-    ''' <summary>
-    ''' Under Mono the test domain's first proxy loads the settings without LorsaNix.Tests.dll.config
-    ''' (src/app.config) and empties ConfigurationManager.AppSettings: the proxies these screens create
-    ''' would keep the compiled Url and the template would miss ServidorServicios. Make that happen
-    ''' once here, then give both that file's values, as LorsaNix.exe reads its own.
-    ''' </summary>
-    Shared Sub New()
-        Dim ws As New tordaRo.Service1
-        Dim archivo = ConfigurationManager.OpenExeConfiguration(ConfigurationUserLevel.None)
-        Dim ajustes = CType(GetType(frmPrincipal).Assembly.GetType("LorsaNix.My.MySettings").GetProperty("Default", BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing), ApplicationSettingsBase)
-        For Each s As SettingElement In CType(archivo.GetSection("applicationSettings/LorsaNix.My.MySettings"), ClientSettingsSection).Settings
-            ajustes(s.Name) = s.Value.ValueXml.InnerText
-        Next
-        For Each k In archivo.AppSettings.Settings.AllKeys
-            ConfigurationManager.AppSettings(k) = archivo.AppSettings.Settings(k).Value
-        Next
-    End Sub
 
     ''' <summary>
     ''' Saves one batch of 105-peso top-ups for the clients on the Saldos screen (job S6), answering

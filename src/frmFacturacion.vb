@@ -183,9 +183,9 @@ Public Class frmFacturacion
                             cliente = CType(drDatosGrupo.Item("CtaMaestra"), Long)
                             Grupo = CType(dr.Item("Cliente/Grupo"), Integer)
                         Next
-                    ' Type 1 bills a single client. Cliente/Grupo is the client number itself, and
-                    ' the group comes from the client's GrupoFact.
-                    Case 1
+                    ' Types 1 and 3 bill a single client. Cliente/Grupo is the client number itself,
+                    ' and the group comes from the client's GrupoFact.
+                    Case 1, 3
                         dtCorreosEnvio = ConvertToDataTable(ws.ObtieneCorreosPELRERA(CType(dr.Item("Cliente/Grupo"), Integer)))
                         dtDatosCliente = ConvertToDataTable(ws.ObtieneCliente(CType(dr.Item("Cliente/Grupo"), Integer)))
                         For Each drDatosCliente As DataRow In dtDatosCliente.Rows

@@ -16,7 +16,7 @@ Partial Public Class frmFacturacionTransacc
     ''' carry their folio and line number. Errors are not thrown. The method sets MsgeError, sets
     ''' dtGroup to Nothing, reports progress 99 and returns.
     ''' </summary>
-    Private Sub BackgroundWorkerFacturas_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs)
+    Private Sub BackgroundWorkerFacturas_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorkerFacturas.DoWork
 
         ' Folios are the last issued number plus one and are only counted up here. Example: if
         ' ObtieneFolio returns 120, the first invoice is "A - 121" and the next is "A - 122".
@@ -30,7 +30,7 @@ Partial Public Class frmFacturacionTransacc
 
         dtFact.Columns.Add("Excluir") : dtFact.Columns.Add("Consecutivo") : dtFact.Columns.Add("NoEs") : dtFact.Columns.Add("Notransac") : dtFact.Columns.Add("NoCliente", GetType(Integer)) : dtFact.Columns.Add("Nombre")
         dtFact.Columns.Add("NoVehiculo") : dtFact.Columns.Add("Fecha", GetType(DateTime)) : dtFact.Columns.Add("Litros", GetType(Decimal)) : dtFact.Columns.Add("Pesos", GetType(Decimal))
-        dtFact.Columns.Add("NoProducto") : dtFact.Columns.Add("bitFacturaGrupo") : dtFact.Columns.Add("ID_GrupoFact")
+        dtFact.Columns.Add("NoProducto") : dtFact.Columns.Add("bitFacturaGrupo") : dtFact.Columns.Add("ID_GrupoFact", GetType(Integer))
         dtFact.Columns.Add("NombreGrupo") : dtFact.Columns.Add("dblPrecioU") : dtFact.Columns.Add("dblIVA", GetType(Decimal)) : dtFact.Columns.Add("dblMontoIVA", GetType(Decimal))
         dtFact.Columns.Add("dblSubtotal", GetType(Decimal)) : dtFact.Columns.Add("dblTotal", GetType(Decimal)) : dtFact.Columns.Add("strTotalLetra") : dtFact.Columns.Add("strDescripcion")
         dtFact.Columns.Add("Folio") : dtFact.Columns.Add("strLetraFolio") : dtFact.Columns.Add("intPartida") : dtFact.Columns.Add("bitFactComisionSeparado") : dtFact.Columns.Add("SubtotalComision", GetType(Decimal))
@@ -189,7 +189,7 @@ Partial Public Class frmFacturacionTransacc
                     ' The amount in words is taken after the totals are final, so it includes any
                     ' commission that was folded in.
                     drGroup("strTotalLetra") = ws.ObtieneTotalLetra(drGroup("dblTotal"))
-                    Dim rows As DataRow() = dtFact.Select("bitFacturaGrupo = True")
+                    Dim rows As DataRow() = dtFact.Select("bitFacturaGrupo = True AND ID_GrupoFact = " & drGroup("ID_GrupoFact"))
                     Dim intPartida As Integer = 1 'contador transacciones
 
                     For j As Integer = 0 To rows.Length - 1

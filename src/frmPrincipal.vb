@@ -132,8 +132,6 @@ Partial Public Class frmPrincipal
         AddHandler Saldos.ImprimirRecibo, AddressOf Imprime
         AddHandler Saldos.EnviaCorreo, AddressOf EnviaCorreo
         AddHandler Saldos.Mensaje, AddressOf MuestraMensaje
-        Saldos.Inicio()
-        DatosClientes.Inicio()
 
         AgregarOpcion("Saldos", Saldos, My.Resources.deposit, PantallaSaldos)
         AgregarOpcion("Reportes", ReporteRecibos, My.Resources.reportesel, PantallaReporte)
@@ -148,6 +146,8 @@ Partial Public Class frmPrincipal
         AgregarOpcion("Extractor", ExtractorFacturas, My.Resources.descargar, PantallaExtractor)
         AgregarOpcion("Facturas", ReporteFacturas, My.Resources.PDF_SELECT, PantallaFacturasRealizadas)
         Dim selecciones() As Boolean = {SeleccionSaldos, SeleccionReporte, SeleccionPoliza, SeleccionClientes, SeleccionReimpresion, SeleccionCatGposMayores, SeleccionCatGpoFact, SeleccionCatLayout, SeleccionFacturacion, False, SeleccionExtractor, SeleccionPanatallaFacturasRealizadas}
+        Saldos.Inicio()
+        DatosClientes.Inicio()
         If Array.IndexOf(selecciones, True) >= 0 Then SeleccionaOpcion(Array.IndexOf(selecciones, True))
     End Sub
 

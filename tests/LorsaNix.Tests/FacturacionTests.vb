@@ -2,8 +2,8 @@ Imports LorsaNix
 
 ''' <summary>
 ''' Invoicing (jobs T1-T6): frmFacturacionTransacc (option 8) lists and previews, frmFacturacion
-''' (option 9) issues, against the stub server. Tests share its data: T5 bills only two of client
-''' 1003's transactions (November 1 to December 1); the others check sums of what is listed.
+''' (option 9) issues, against the stub server. Tests share its data: T5 bills client 1003's transactions
+''' but its last day's; the others check against what is listed.
 ''' </summary>
 <Collection("Programa")>
 Public Class FacturacionTests
@@ -14,10 +14,20 @@ Public Class FacturacionTests
 
     ''' <summary>Opens the program and goes to option 8.</summary>
     Private Sub Abre()
+        ' Under Mono the first web proxy swaps the process's config system for System.Web's, which
+        ' does not read this test assembly's config (ServidorServicios) nor My.Settings; put the
+        ' client one back, and point the screens' own proxies where frmPrincipal's point.
+        Dim proxy As New LorsaNix.tordaRo.Service1()
+        Dim sistema = GetType(Configuration.ConfigurationManager).GetField("configSystem", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static)
+        sistema.SetValue(Nothing, Activator.CreateInstance(GetType(Configuration.ConfigurationManager).Assembly.GetType("System.Configuration.ClientConfigurationSystem"), True))
         frm = UI.Principal()
         ft = CType(UI.Campo(frm, "FacturacionTransacc"), frmFacturacionTransacc)
         fa = CType(UI.Campo(frm, "Facturacion"), frmFacturacion)
         UI.Ejecuta(Sub() frm.SeleccionaOpcion(8))
+        ft.ws.Url = UI.Campo(frm, "ws").Url
+        fa.ws.Url = ft.ws.Url
+        ft.wsFact.Url = UI.Campo(frm, "wsf").Url
+        UI.Campo(fa, "wsFact").Url = ft.wsFact.Url
     End Sub
 
     Private Function Caja(nombre As String) As TextBox
@@ -87,29 +97,34 @@ Public Class FacturacionTests
     Public Sub T2_ListaConFiltrosYCuentaLasMarcadas()
         Abre()
         Try
-            ' Client 1004, December only, no Premium: its Diesel of December 4.
+            Dim todas = Carga(Sub() Caja("TxtCliente").Text = "1004").Rows.Cast(Of DataRow).ToList()
+            Dim ultimo = todas.Max(Function(r) CDate(r("Fecha")).Date)
+            Dim lista = Function(t As DataTable) t.Rows.Cast(Of DataRow).Select(Function(r) r("Notransacc") & "-" & r("NoEs"))
+            Dim esperado = Function(cond As Func(Of DataRow, Boolean)) todas.Where(cond).Select(Function(r) r("Notransacc") & "-" & r("NoEs"))
+            ' No Premium, the last 6 days up to its last transaction.
             Dim dt = Carga(Sub()
-                               Caja("TxtCliente").Text = "1004"
                                Marca("chBoxPremium").Checked = False
                                Marca("chboxRangoFechas").Checked = True
-                               UI.Control(Of DateTimePicker)(ft, "dpickFecInicial").Value = New Date(2026, 12, 1)
-                               UI.Control(Of DateTimePicker)(ft, "dpickFecFinal").Value = New Date(2026, 12, 31)
+                               UI.Control(Of DateTimePicker)(ft, "dpickFecInicial").Value = ultimo.AddDays(-6)
+                               UI.Control(Of DateTimePicker)(ft, "dpickFecFinal").Value = ultimo
                            End Sub)
-            Assert.Equal({"1004 DIESEL 2026-12-04"}, dt.Rows.Cast(Of DataRow).Select(Function(r) r("NoCliente") & " " & r("strDescripcion") & " " & CDate(r("Fecha")).ToString("yyyy-MM-dd")))
-            ' Without the range, vehicles 1 to 2 only: the Magna of vehicle 2.
+            Assert.Equal(esperado(Function(r) r("strDescripcion") <> "PREMIUM" AndAlso CDate(r("Fecha")).Date >= ultimo.AddDays(-6)), lista(dt))
+            ' No range: cut-off the day before the last one, vehicles 1 to 2.
             dt = Carga(Sub()
                            Marca("chboxRangoFechas").Checked = False
+                           UI.Control(Of DateTimePicker)(ft, "dpickFecCorte").Value = ultimo.AddDays(-1)
                            Caja("TxtVehiculo1").Text = "1"
                            Caja("TxtVehiculo2").Text = "2"
                        End Sub)
-            Assert.Equal({"2 MAGNA"}, dt.Rows.Cast(Of DataRow).Select(Function(r) r("NoVehiculo") & " " & r("strDescripcion")))
+            Assert.Equal(esperado(Function(r) r("strDescripcion") <> "PREMIUM" AndAlso CDate(r("Fecha")).Date < ultimo AndAlso CInt(r("NoVehiculo")) <= 2), lista(dt))
+            Assert.NotEmpty(dt.Rows)
 
             Dim etiqueta = UI.Control(Of Label)(ft, "lblNumTransacciones")
             UI.Ejecuta(Sub() UI.Llama(Marca("chboxSeleccionar"), "OnClick", EventArgs.Empty))
-            Assert.Equal("1 transacciones.", UI.Ejecuta(Function() etiqueta.Text))
+            Assert.Equal(dt.Rows.Count & " transacciones.", UI.Ejecuta(Function() etiqueta.Text))
             Assert.True(CBool(dt.Rows(0)("Excluir")))
             UI.Ejecuta(Sub() UI.Llama(UI.Control(Of DataGridView)(ft, "dgvTransacciones"), "OnCellContentClick", New DataGridViewCellEventArgs(0, 0)))
-            Assert.Equal("0 transacciones.", UI.Ejecuta(Function() etiqueta.Text))
+            Assert.Equal(dt.Rows.Count - 1 & " transacciones.", UI.Ejecuta(Function() etiqueta.Text))
         Finally
             UI.Cierra(frm)
         End Try
@@ -187,13 +202,16 @@ Public Class FacturacionTests
     Public Sub T5_FacturarEmiteFoliosYQuitaLasTransacciones()
         Abre()
         Try
+            ' Every transaction of 1003 but its last day's, which stays for the other tests.
+            Dim todas = Carga(Sub() Caja("TxtCliente").Text = "1003").Rows.Cast(Of DataRow).ToList()
+            Dim ultimo = todas.Max(Function(r) CDate(r("Fecha")).Date)
             Dim filtros = Sub()
                               Caja("TxtCliente").Text = "1003"
                               Marca("chboxRangoFechas").Checked = True
-                              UI.Control(Of DateTimePicker)(ft, "dpickFecInicial").Value = New Date(2026, 11, 1)
-                              UI.Control(Of DateTimePicker)(ft, "dpickFecFinal").Value = New Date(2026, 12, 1)
+                              UI.Control(Of DateTimePicker)(ft, "dpickFecInicial").Value = New Date(2000, 1, 1)
+                              UI.Control(Of DateTimePicker)(ft, "dpickFecFinal").Value = ultimo.AddDays(-1)
                           End Sub
-            Assert.Equal(2, Carga(filtros).Rows.Count)
+            Assert.Equal(todas.Where(Function(r) CDate(r("Fecha")).Date < ultimo).Count(), Carga(filtros).Rows.Count)
             Dim enc = VistaPrevia()
             Dim a = enc.Select("strLetraFolio = 'A'").Single()
             Dim b = enc.Select("strLetraFolio = 'B'").Single()

@@ -145,6 +145,9 @@ Partial Public Class frmPrincipal
         AgregarOpcion("Vista previa", Facturacion, My.Resources.factura16_select, False)
         AgregarOpcion("Extractor", ExtractorFacturas, My.Resources.descargar, PantallaExtractor)
         AgregarOpcion("Facturas", ReporteFacturas, My.Resources.PDF_SELECT, PantallaFacturasRealizadas)
+        ' Both read ParentForm, so they start once their screens sit on this form.
+        Saldos.Inicio()
+        DatosClientes.Inicio()
         Dim selecciones() As Boolean = {SeleccionSaldos, SeleccionReporte, SeleccionPoliza, SeleccionClientes, SeleccionReimpresion, SeleccionCatGposMayores, SeleccionCatGpoFact, SeleccionCatLayout, SeleccionFacturacion, False, SeleccionExtractor, SeleccionPanatallaFacturasRealizadas}
         Saldos.Inicio()
         DatosClientes.Inicio()

@@ -14,20 +14,10 @@ Public Class FacturacionTests
 
     ''' <summary>Opens the program and goes to option 8.</summary>
     Private Sub Abre()
-        ' Under Mono the first web proxy swaps the process's config system for System.Web's, which
-        ' does not read this test assembly's config (ServidorServicios) nor My.Settings; put the
-        ' client one back, and point the screens' own proxies where frmPrincipal's point.
-        Dim proxy As New LorsaNix.tordaRo.Service1()
-        Dim sistema = GetType(Configuration.ConfigurationManager).GetField("configSystem", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static)
-        sistema.SetValue(Nothing, Activator.CreateInstance(GetType(Configuration.ConfigurationManager).Assembly.GetType("System.Configuration.ClientConfigurationSystem"), True))
         frm = UI.Principal()
         ft = CType(UI.Campo(frm, "FacturacionTransacc"), frmFacturacionTransacc)
         fa = CType(UI.Campo(frm, "Facturacion"), frmFacturacion)
         UI.Ejecuta(Sub() frm.SeleccionaOpcion(8))
-        ft.ws.Url = UI.Campo(frm, "ws").Url
-        fa.ws.Url = ft.ws.Url
-        ft.wsFact.Url = UI.Campo(frm, "wsf").Url
-        UI.Campo(fa, "wsFact").Url = ft.wsFact.Url
     End Sub
 
     Private Function Caja(nombre As String) As TextBox

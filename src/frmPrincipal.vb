@@ -149,8 +149,6 @@ Partial Public Class frmPrincipal
         Saldos.Inicio()
         DatosClientes.Inicio()
         Dim selecciones() As Boolean = {SeleccionSaldos, SeleccionReporte, SeleccionPoliza, SeleccionClientes, SeleccionReimpresion, SeleccionCatGposMayores, SeleccionCatGpoFact, SeleccionCatLayout, SeleccionFacturacion, False, SeleccionExtractor, SeleccionPanatallaFacturasRealizadas}
-        Saldos.Inicio()
-        DatosClientes.Inicio()
         If Array.IndexOf(selecciones, True) >= 0 Then SeleccionaOpcion(Array.IndexOf(selecciones, True))
     End Sub
 

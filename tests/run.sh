@@ -9,14 +9,14 @@ dotnet build stubs/Servicios/Servicios.vbproj -nologo -v q
 dotnet build tests/LorsaNix.Tests/LorsaNix.Tests.vbproj -nologo -v q
 pids=()
 trap 'kill "${pids[@]}" 2>/dev/null || true' EXIT
-if [ -z "${DISPLAY:-}" ]; then
-  Xvfb :97 -screen 0 1280x1024x24 -nolisten tcp & pids+=($!)
-  export DISPLAY=:97
-fi
 rm -rf "$LORSANIX_CORREOS"
 (cd stubs/Servicios && exec dotnet bin/Debug/net10.0/Servicios.dll --urls http://127.0.0.1:5080 --smtp-port 2525 --correos "$LORSANIX_CORREOS") & pids+=($!)
 for _ in $(seq 60); do
   curl -sf -o /dev/null "http://127.0.0.1:5080/wsPELRERA/Service1.asmx?wsdl" && break
   sleep 1
 done
-dotnet test tests/LorsaNix.Tests/LorsaNix.Tests.vbproj --no-build "$@"
+if [ -z "${DISPLAY:-}" ]; then
+  xvfb-run -a -s "-screen 0 1280x1024x24" dotnet test tests/LorsaNix.Tests/LorsaNix.Tests.vbproj --no-build "$@"
+else
+  dotnet test tests/LorsaNix.Tests/LorsaNix.Tests.vbproj --no-build "$@"
+fi

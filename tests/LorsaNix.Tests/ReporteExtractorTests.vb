@@ -9,26 +9,6 @@ Public Class ReporteExtractorTests
 
 #Region "Ayudas"
     ''' <summary>
-    ''' Under Mono, in the test host, My.Settings keeps its defaults (frmDescargaLayouts and frmExtractor
-    ''' take their proxies' addresses from it) and the first proxy built empties
-    ''' ConfigurationManager.AppSettings (where the template reads ServidorServicios): build one here,
-    ''' then put the config file's values back in both.
-    ''' </summary>
-    Shared Sub New()
-        Dim ajustes As Object = Type.GetType("LorsaNix.My.MySettings, LorsaNix").GetProperty("Default").GetValue(Nothing)
-        Dim mapa As New Configuration.ExeConfigurationFileMap With {.ExeConfigFilename = AppDomain.CurrentDomain.SetupInformation.ConfigurationFile}
-        Dim cfg = Configuration.ConfigurationManager.OpenMappedExeConfiguration(mapa, Configuration.ConfigurationUserLevel.None)
-        Dim seccion = CType(cfg.GetSection("applicationSettings/LorsaNix.My.MySettings"), Configuration.ClientSettingsSection)
-        Dim primero As New tordaRo.Service1
-        For Each s As Configuration.SettingElement In seccion.Settings
-            ajustes(s.Name) = s.Value.ValueXml.InnerText
-        Next
-        For Each k In cfg.AppSettings.Settings.AllKeys
-            If Configuration.ConfigurationManager.AppSettings(k) <> cfg.AppSettings.Settings(k).Value Then Configuration.ConfigurationManager.AppSettings(k) = cfg.AppSettings.Settings(k).Value
-        Next
-    End Sub
-
-    ''' <summary>
     ''' The program's download folder C:\GalnodorSystem\Descargas\ as MONO_IOMAP=all maps its writes: a
     ''' "C:" folder in the current directory (File.Exists and File.Delete do not map backslashes).
     ''' </summary>

@@ -59,7 +59,7 @@ Public Class ReportesReimpresionTests
                        UI.Control(Of TextBox)(r, "txtFolioIni").Text = ini
                        UI.Control(Of TextBox)(r, "txtFolioFin").Text = fin
                    End Sub)
-        Pulsa(frm, "Generar")
+        UI.Boton(frm, "Generar")
         Return UI.Ejecuta(Function() CType(UI.Control(Of DataGridView)(r, "dgvReporte").DataSource, DataTable))
     End Function
 
@@ -83,10 +83,6 @@ Public Class ReportesReimpresionTests
         Return UI.Ejecuta(Function() UI.Todos(Barra(frm)).Any(Function(c) c.Name = "btn" & texto))
     End Function
 
-    Private Shared Sub Pulsa(frm As frmPrincipal, texto As String)
-        UI.Ejecuta(Sub() UI.Control(Of Button)(Barra(frm), "btn" & texto).PerformClick())
-    End Sub
-
     Private Shared Function Columna(dt As DataTable, nombre As String) As List(Of String)
         Return dt.Rows.Cast(Of DataRow).Select(Function(f) f(nombre).ToString()).ToList()
     End Function
@@ -103,7 +99,7 @@ Public Class ReportesReimpresionTests
             Assert.Equal(dt.Rows.Count & " registros.", UI.Ejecuta(Function() UI.Control(Of Label)(Reporte(frm), "lblRegistros").Text))
 
             UI.Ejecuta(Sub() UI.Control(Of TextBox)(Reporte(frm), "txtCliente").Text = "504")
-            Pulsa(frm, "Generar")
+            UI.Boton(frm, "Generar")
             Assert.Equal("No se encontraron recibos con los filtros indicados", UI.UltimoMensaje())
             Assert.Equal(0, UI.Ejecuta(Function() UI.Control(Of DataGridView)(Reporte(frm), "dgvReporte").Rows.Count))
             Assert.Empty(UI.Errores)
@@ -120,7 +116,7 @@ Public Class ReportesReimpresionTests
             Dim folios = GuardaLote(frm, 501, 502)
             GeneraReporte(frm, folios(0), folios(1))
             UI.Ejecuta(Sub() UI.Control(Of TextBox)(Reporte(frm), "txtArchivo").Text = archivo)
-            Pulsa(frm, "Exportar")
+            UI.Boton(frm, "Exportar")
             Assert.Equal("Reporte exportado en " & archivo, UI.UltimoMensaje())
             Using libro As New XLWorkbook(archivo)
                 Dim hoja = libro.Worksheet("Recibos")
@@ -142,10 +138,10 @@ Public Class ReportesReimpresionTests
         Dim frm = UI.Principal()
         Try
             UI.Ejecuta(Sub() frm.SeleccionaOpcion(1))
-            Pulsa(frm, "Exportar")
+            UI.Boton(frm, "Exportar")
             Assert.Equal("Genere un reporte con información antes de exportar", UI.UltimoMensaje())
             UI.Ejecuta(Sub() UI.Control(Of DateTimePicker)(Reporte(frm), "dtpFechaIni").Value = Today.AddDays(1))
-            Pulsa(frm, "Generar")
+            UI.Boton(frm, "Generar")
             Assert.Equal("La fecha inicial no puede ser mayor a la fecha final", UI.UltimoMensaje())
             Assert.Null(UI.Ejecuta(Function() UI.Control(Of DataGridView)(Reporte(frm), "dgvReporte").DataSource))
         Finally
@@ -174,7 +170,7 @@ Public Class ReportesReimpresionTests
         Try
             Dim folios = GuardaLote(frm, 501, 502)
             BuscaFolio(frm, folios(0))
-            Pulsa(frm, "Reimprimir")
+            UI.Boton(frm, "Reimprimir")
             UI.Espera(Function() Application.OpenForms.Cast(Of Form).Any(Function(f) f.Name = "frmVistaPrevia"))
             Dim vista = UI.Ejecuta(Function() Application.OpenForms.Cast(Of Form).First(Function(f) f.Name = "frmVistaPrevia"))
             Assert.Equal("rptReciboSaldos_RALROTRA.rdlc - Vista previa", UI.Ejecuta(Function() vista.Text))
@@ -193,7 +189,7 @@ Public Class ReportesReimpresionTests
             Dim folios = GuardaLote(frm, 501, 502)
             BuscaFolio(frm, folios(0))
             UI.Responde(DialogResult.Yes)
-            Pulsa(frm, "Cancelar")
+            UI.Boton(frm, "Cancelar")
             Assert.Contains("Recibos cancelados correctamente", UI.Mensajes)
             Dim dt = UI.Ejecuta(Function() CType(UI.Control(Of DataGridView)(Busqueda(frm), "dgvRecibos").DataSource, DataTable))
             Assert.Equal({"CANCELADO", "CANCELADO"}, Columna(dt, "Estatus"))
@@ -213,7 +209,7 @@ Public Class ReportesReimpresionTests
             Dim folios = GuardaLote(frm, 501)
             BuscaFolio(frm, folios(0))
             UI.Responde(DialogResult.No)
-            Pulsa(frm, "Cancelar")
+            UI.Boton(frm, "Cancelar")
             Assert.DoesNotContain("Recibos cancelados correctamente", UI.Mensajes)
             Assert.Equal({"ACTIVO"}, Columna(BuscaFolio(frm, folios(0)), "Estatus"))
         Finally
@@ -227,7 +223,7 @@ Public Class ReportesReimpresionTests
         Try
             Dim folios = GuardaLote(frm, 501)
             BuscaFolio(frm, folios(0))
-            Pulsa(frm, "Regresar")
+            UI.Boton(frm, "Regresar")
             Assert.False(HayBoton(frm, "Regresar") Or HayBoton(frm, "Reimprimir"))
             Assert.Equal("", UI.Ejecuta(Function() UI.Control(Of TextBox)(Busqueda(frm), "txtFolio").Text))
             Assert.Null(UI.Ejecuta(Function() UI.Control(Of DataGridView)(Busqueda(frm), "dgvRecibos").DataSource))

@@ -11,19 +11,6 @@ Imports LorsaNix
 Public Class SaldosPolizasTests
 
 #Region "Ayudas"
-    ''' <summary>
-    ''' Under Mono the test domain's first proxy (a Service1 field of frmPrincipal) empties
-    ''' ConfigurationManager.AppSettings, where the template reads ServidorServicios and Usuario: make
-    ''' that happen once here and put the config file's keys back.
-    ''' </summary>
-    Shared Sub New()
-        Dim ws As New tordaRo.Service1
-        Dim cfg = Configuration.ConfigurationManager.OpenExeConfiguration(Configuration.ConfigurationUserLevel.None)
-        For Each k In cfg.AppSettings.Settings.AllKeys
-            Configuration.ConfigurationManager.AppSettings(k) = cfg.AppSettings.Settings(k).Value
-        Next
-    End Sub
-
     ''' <summary>Raises the control's KeyDown as a key press would.</summary>
     Private Shared Sub Tecla(c As Control, k As Keys)
         UI.Ejecuta(Sub() GetType(Control).GetMethod("OnKeyDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {New KeyEventArgs(k)}))
@@ -45,11 +32,6 @@ Public Class SaldosPolizasTests
     Private Shared Function Botones(frm As Form) As String
         Return UI.Ejecuta(Function() String.Join(",", UI.Todos(frm).OfType(Of Button).Where(Function(b) b.Name.StartsWith("btn") AndAlso b.Parent.Name = "flpBotones").Select(Function(b) b.Text)))
     End Function
-
-    ''' <summary>Clicks the bar button (screens hold controls of the same names).</summary>
-    Private Shared Sub Boton(frm As Form, texto As String)
-        UI.Ejecuta(Sub() UI.Control(Of Button)(CType(UI.Campo(frm, "flpBotones"), Control), "btn" & texto).PerformClick())
-    End Sub
 
     Private Shared Function Msg(frm As Form) As String
         Return UI.Ejecuta(Function() CType(UI.Campo(frm, "lblMensaje"), Control).Text)

@@ -175,9 +175,9 @@ Public Module UI
                        End Function)
     End Function
 
-    ''' <summary>Clicks the button of the template's bar with that text.</summary>
+    ''' <summary>Clicks the button of the template's bar with that text (screens hold buttons of the same names).</summary>
     Public Sub Boton(frm As Form, texto As String)
-        Ejecuta(Sub() Control(Of Button)(frm, "btn" & texto).PerformClick())
+        Ejecuta(Sub() Control(Of Button)(CType(Campo(frm, "flpBotones"), Control), "btn" & texto).PerformClick())
     End Sub
 
     Public Sub Cierra(frm As Form)

@@ -8,7 +8,7 @@ Public Class frmAgregarGpoFact
     Public Property ws As Service1
 
 #Region "Atributos"
-    Private validador As New ctrValidador
+    Protected validador As New ctrValidador
 #End Region
 
     Private Sub frmAgregarGpoFact_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -47,7 +47,31 @@ Public Class frmAgregarGpoFact
             Return
         End If
 
+        Guardar()
+
+    End Sub
+
+    ''' <summary>
+    ''' Da de alta el grupo de facturación con los datos capturados.
+    ''' </summary>
+    Protected Overridable Sub Guardar()
         Dim GrupoFact As New PELRERA_GruposFact
+        LlenaGrupoFact(GrupoFact)
+        GrupoFact.FechaAlta = Date.Now
+
+        Try
+            ws.AgregaGrupoFact(GrupoFact)
+            MessageBox.Show("Grupo de facturación agregado correctamente.")
+            Me.DialogResult = Windows.Forms.DialogResult.OK
+        Catch ex As Exception
+            MessageBox.Show("Error al agregar el grupo de facturación: " & ex.Message)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Pasa los datos capturados al grupo de facturación.
+    ''' </summary>
+    Protected Sub LlenaGrupoFact(GrupoFact As PELRERA_GruposFact)
         With GrupoFact
             .Nombre = txtNombre.Text.Trim
             .RazonSocial = txtRazonSocial.Text.Trim
@@ -65,16 +89,6 @@ Public Class frmAgregarGpoFact
             .intTipoPago = cboTipoPago.SelectedValue
             .TipoPago = cboTipoPago.Text
             .CtaPago = txtCtaPago.Text.Trim
-            .FechaAlta = Date.Now
         End With
-
-        Try
-            ws.AgregaGrupoFact(GrupoFact)
-            MessageBox.Show("Grupo de facturación agregado correctamente.")
-            Me.DialogResult = Windows.Forms.DialogResult.OK
-        Catch ex As Exception
-            MessageBox.Show("Error al agregar el grupo de facturación: " & ex.Message)
-        End Try
-
     End Sub
 End Class

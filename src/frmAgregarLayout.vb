@@ -8,7 +8,7 @@ Public Class frmAgregarLayout
     Public Property ws As Service1
 
 #Region "Atributos"
-    Private validador As New ctrValidador
+    Protected validador As New ctrValidador
 #End Region
 
     Private Sub frmAgregarLayout_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -46,14 +46,17 @@ Public Class frmAgregarLayout
             Return
         End If
 
+        Guardar()
+
+    End Sub
+
+    ''' <summary>
+    ''' Da de alta el layout con los datos capturados.
+    ''' </summary>
+    Protected Overridable Sub Guardar()
         Dim Layout As New PELRERA_ObtieneLayouts
-        With Layout
-            .Nombre = txtNombre.Text.Trim
-            .ProcedimientoSP = txtProcedimiento.Text.Trim
-            .Tipo = cboExtension.SelectedValue
-            .Extension = cboExtension.Text
-            .FechaAlta = Date.Now
-        End With
+        LlenaLayout(Layout)
+        Layout.FechaAlta = Date.Now
 
         Try
             ws.AgregarLayouts(Layout)
@@ -62,6 +65,17 @@ Public Class frmAgregarLayout
         Catch ex As Exception
             MessageBox.Show("Error al agregar el layout: " & ex.Message)
         End Try
+    End Sub
 
+    ''' <summary>
+    ''' Pasa los datos capturados al layout.
+    ''' </summary>
+    Protected Sub LlenaLayout(Layout As PELRERA_ObtieneLayouts)
+        With Layout
+            .Nombre = txtNombre.Text.Trim
+            .ProcedimientoSP = txtProcedimiento.Text.Trim
+            .Tipo = cboExtension.SelectedValue
+            .Extension = cboExtension.Text
+        End With
     End Sub
 End Class

@@ -13,7 +13,7 @@ if [ -z "${DISPLAY:-}" ]; then
   Xvfb :98 -screen 0 1280x1024x24 -nolisten tcp & pids+=($!)
   export DISPLAY=:98
 fi
-(cd stubs/Servicios && exec dotnet bin/Debug/net10.0/Servicios.dll --urls http://127.0.0.1:5080 --smtp-port 2525 --correos "$LORSANIX_CORREOS") & pids+=($!)
+(cd stubs/Servicios && Logging__LogLevel__Default=Warning exec dotnet bin/Debug/net10.0/Servicios.dll --urls http://127.0.0.1:5080 --smtp-port 2525 --correos "$LORSANIX_CORREOS") & pids+=($!)
 for _ in $(seq 60); do
   curl -sf -o /dev/null "http://127.0.0.1:5080/wsPELRERA/Service1.asmx?wsdl" && break
   sleep 1

@@ -10,7 +10,7 @@ dotnet build tests/LorsaNix.Tests/LorsaNix.Tests.vbproj -nologo -v q
 pids=()
 trap 'kill "${pids[@]}" 2>/dev/null || true' EXIT
 rm -rf "$LORSANIX_CORREOS"
-(cd stubs/Servicios && exec dotnet bin/Debug/net10.0/Servicios.dll --urls http://127.0.0.1:5080 --smtp-port 2525 --correos "$LORSANIX_CORREOS") & pids+=($!)
+(cd stubs/Servicios && Logging__LogLevel__Default=Warning exec dotnet bin/Debug/net10.0/Servicios.dll --urls http://127.0.0.1:5080 --smtp-port 2525 --correos "$LORSANIX_CORREOS") & pids+=($!)
 for _ in $(seq 60); do
   curl -sf -o /dev/null "http://127.0.0.1:5080/wsPELRERA/Service1.asmx?wsdl" && break
   sleep 1

@@ -293,9 +293,18 @@ Public Class ReporteExtractorTests
             Assert.Contains("Folio=""121""", zip("EMP010101AB1-A-121.xml"))
             rango(900000, 900001)
             UI.Espera(Function() mensaje.Text = "No existen facturas para descargar")
-            ' Cancelar as soon as the extraction has started.
-            IO.File.Delete(Descargas & "EMP010101AB1-A-118.zip")
-            rango(118, 121)
+            ' Cancelar as soon as the extraction has started: with 100 invoices fetched one by one
+            ' the worker is still downloading when the click arrives, and it stops between files.
+            Dim ws As New tordaRo.Service1
+            Dim primero = NuevaFactura(ws)
+            Dim ultimo = primero
+            For i = 2 To 100
+                ultimo = NuevaFactura(ws)
+            Next
+            For f = primero To ultimo
+                IO.File.Delete(Descargas & "EMP010101AB1-A-" & f & ".zip")
+            Next
+            rango(primero, ultimo)
             UI.Ejecuta(Sub()
                            Dim cancelar = UI.Control(Of Button)(ex, "btnCancelar")
                            While Not cancelar.Enabled
@@ -304,7 +313,7 @@ Public Class ReporteExtractorTests
                            cancelar.PerformClick()
                        End Sub)
             UI.Espera(Function() mensaje.Text = "Descarga cancelada por el usuario")
-            Assert.False(IO.File.Exists(Descargas & "EMP010101AB1-A-118.zip"))
+            Assert.True(Enumerable.Range(primero, 100).Count(Function(f) IO.File.Exists(Descargas & "EMP010101AB1-A-" & f & ".zip")) < 100)
             Assert.Empty(UI.Errores)
         Finally
             UI.Cierra(p)

@@ -180,6 +180,18 @@ Public Module UI
         Ejecuta(Sub() Control(Of Button)(CType(Campo(frm, "flpBotones"), Control), "btn" & texto).PerformClick())
     End Sub
 
+    ''' <summary>Closes every form and ends the UI thread's message loop.</summary>
+    Public Sub Termina()
+        If hilo Is Nothing Then Return
+        ancla.Invoke(Sub()
+                         For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x IsNot ancla).ToList()
+                             f.Close()
+                         Next
+                         Application.ExitThread()
+                     End Sub)
+        hilo.Join(10000)
+    End Sub
+
     Public Sub Cierra(frm As Form)
         Ejecuta(Sub()
                     For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x IsNot ancla AndAlso x IsNot frm AndAlso x.Owner Is Nothing AndAlso x.Visible).ToList()
@@ -194,4 +206,14 @@ End Module
 ''' <summary>All tests share one UI thread and one server, so they run one at a time.</summary>
 <CollectionDefinition("Programa", DisableParallelization:=True)>
 Public Class ColeccionPrograma
+    Implements ICollectionFixture(Of FinPrograma)
+End Class
+
+''' <summary>After the last test the UI thread's loop ends, so the test host can exit.</summary>
+Public Class FinPrograma
+    Implements IDisposable
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        UI.Termina()
+    End Sub
 End Class

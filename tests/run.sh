@@ -16,7 +16,7 @@ for _ in $(seq 60); do
   sleep 1
 done
 if [ -z "${DISPLAY:-}" ]; then
-  xvfb-run -a -s "-screen 0 1280x1024x24" dotnet test tests/LorsaNix.Tests/LorsaNix.Tests.vbproj --no-build "$@"
+  xvfb-run -a -s "-screen 0 1280x1024x24" dotnet test tests/LorsaNix.Tests/LorsaNix.Tests.vbproj --no-build "$@" -- RunConfiguration.DisableAppDomain=true
 else
-  dotnet test tests/LorsaNix.Tests/LorsaNix.Tests.vbproj --no-build "$@"
+  dotnet test tests/LorsaNix.Tests/LorsaNix.Tests.vbproj --no-build "$@" -- RunConfiguration.DisableAppDomain=true
 fi

@@ -16,14 +16,16 @@ Public Module UI
     Public ReadOnly Errores As New List(Of Exception)
 
     ''' <summary>
-    ''' Under Mono the test domain's first proxy reloads the settings without LorsaNix.Tests.dll.config
-    ''' (src/app.config) and empties ConfigurationManager.AppSettings: the proxies the screens create
-    ''' would keep the compiled Url and the template would miss ServidorServicios. Make that happen
-    ''' once here, then give both that file's values, as LorsaNix.exe reads its own.
+    ''' The tests run in the test host's own domain (tests/run.sh turns the separate domain off: Mono
+    ''' crashes unloading one that held WinForms), so the settings are not read from
+    ''' LorsaNix.Tests.dll.config (src/app.config), and under Mono the first proxy empties
+    ''' ConfigurationManager.AppSettings: the proxies the screens create would keep the compiled Url
+    ''' and the template would miss ServidorServicios. Make that happen once here, then give both that
+    ''' file's values, as LorsaNix.exe reads its own.
     ''' </summary>
     Private Sub Ajustes()
         Dim primero As New LorsaNix.tordaRo.Service1
-        Dim archivo = ConfigurationManager.OpenExeConfiguration(ConfigurationUserLevel.None)
+        Dim archivo = ConfigurationManager.OpenMappedExeConfiguration(New ExeConfigurationFileMap With {.ExeConfigFilename = GetType(UI).Assembly.Location & ".config"}, ConfigurationUserLevel.None)
         Dim ajustes = CType(GetType(LorsaNix.frmPrincipal).Assembly.GetType("LorsaNix.My.MySettings").GetProperty("Default", BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing), ApplicationSettingsBase)
         For Each s As SettingElement In CType(archivo.GetSection("applicationSettings/LorsaNix.My.MySettings"), ClientSettingsSection).Settings
             ajustes(s.Name) = s.Value.ValueXml.InnerText

@@ -277,7 +277,7 @@ Public Class frmFacturacion
                             With layout
                                 .intLayoutID = CType(drLayout.Item("ID_Layout"), Integer)
                                 .intFolio = folio
-                                .strLetraFolio = "A"
+                                .strLetraFolio = FacturaEnc.strLetraFolio
                                 .dtFechaInsert = Date.Now
                             End With
                             ws.InsertEnvioLayout(layout)

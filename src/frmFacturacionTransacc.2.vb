@@ -136,8 +136,8 @@ Partial Public Class frmFacturacionTransacc
 
                 For Each drGroup In dtGroup.Rows
 
-                    ' Max over the flag means that if any row of the group has it set, the whole
-                    ' group is billed with its commission apart.
+                    ' Max over the flag means that if any row of the group has it set, the group's
+                    ' A invoice is cited by the B invoices of the clients billed apart.
                     drGroup("bitFactComisionSeparado") = dtFactGroup.Compute("Max(bitFactComisionSeparado)", String.Format("ID_GrupoFact={0}", drGroup("ID_GrupoFact").ToString()))
                     drGroup("Folio") = "A - " & intFolio
                     drGroup("strLetraFolio") = "A"
@@ -153,10 +153,11 @@ Partial Public Class frmFacturacionTransacc
                     ' cut-off date in TransacParam.
                     drGroup("FinPeriodo") = TransacParam.FechaCorte
 
-                    ' With a separate commission, the A invoice leaves the commission out and
-                    ' records its folio in Referencias so the B invoice can cite it. Without one,
-                    ' the commission is added into the A totals. Example: subtotal 1,000 plus
-                    ' commission 50 gives an A subtotal of 1,050.
+                    ' With a separate commission, the A invoice leaves out the commission of the
+                    ' rows billed apart, keeps that of the other rows, and records its folio in
+                    ' Referencias so the B invoice can cite it. Without one, the whole commission
+                    ' is added into the A totals. Example: subtotal 1,000 plus commission 50 gives
+                    ' an A subtotal of 1,050.
                     If drGroup("bitFactComisionSeparado") = True Then
 
 
@@ -169,13 +170,13 @@ Partial Public Class frmFacturacionTransacc
                         ' Referencias must be filled before the B loop below reads it.
                         Referencias.Add(newReferencia)
 
-                        drGroup("IvaComision") = 0
-                        drGroup("SubtotalComision") = 0
-                        drGroup("TotalComision") = 0
+                        drGroup("IvaComision") = dtFactGroup.Compute("Sum(IvaComision)", String.Format("ID_GrupoFact={0}", drGroup("ID_GrupoFact").ToString())) - dtFactGroup.Compute("Sum(IvaComision)", String.Format("ID_GrupoFact={0} AND bitFactComisionSeparado = True", drGroup("ID_GrupoFact").ToString()))
+                        drGroup("SubtotalComision") = dtFactGroup.Compute("Sum(SubtotalComision)", String.Format("ID_GrupoFact={0}", drGroup("ID_GrupoFact").ToString())) - dtFactGroup.Compute("Sum(SubtotalComision)", String.Format("ID_GrupoFact={0} AND bitFactComisionSeparado = True", drGroup("ID_GrupoFact").ToString()))
+                        drGroup("TotalComision") = dtFactGroup.Compute("Sum(TotalComision)", String.Format("ID_GrupoFact={0}", drGroup("ID_GrupoFact").ToString())) - dtFactGroup.Compute("Sum(TotalComision)", String.Format("ID_GrupoFact={0} AND bitFactComisionSeparado = True", drGroup("ID_GrupoFact").ToString()))
 
-                        drGroup("dblMontoIVA") = dtFactGroup.Compute("Sum(dblMontoIVA)", String.Format("ID_GrupoFact={0}", drGroup("ID_GrupoFact").ToString()))
-                        drGroup("dblSubtotal") = dtFactGroup.Compute("Sum(dblSubtotal)", String.Format("ID_GrupoFact={0}", drGroup("ID_GrupoFact").ToString()))
-                        drGroup("dblTotal") = dtFactGroup.Compute("Sum(dblTotal)", String.Format("ID_GrupoFact={0}", drGroup("ID_GrupoFact").ToString()))
+                        drGroup("dblMontoIVA") = dtFactGroup.Compute("Sum(dblMontoIVA)", String.Format("ID_GrupoFact={0}", drGroup("ID_GrupoFact").ToString())) + drGroup("IvaComision")
+                        drGroup("dblSubtotal") = dtFactGroup.Compute("Sum(dblSubtotal)", String.Format("ID_GrupoFact={0}", drGroup("ID_GrupoFact").ToString())) + drGroup("SubtotalComision")
+                        drGroup("dblTotal") = dtFactGroup.Compute("Sum(dblTotal)", String.Format("ID_GrupoFact={0}", drGroup("ID_GrupoFact").ToString())) + drGroup("TotalComision")
                     Else
                         drGroup("IvaComision") = dtFactGroup.Compute("Sum(IvaComision)", String.Format("ID_GrupoFact={0}", drGroup("ID_GrupoFact").ToString()))
                         drGroup("SubtotalComision") = dtFactGroup.Compute("Sum(SubtotalComision)", String.Format("ID_GrupoFact={0}", drGroup("ID_GrupoFact").ToString()))

@@ -87,6 +87,17 @@ Partial Public Class frmFacturacionTransacc
 
 #Region "Transacciones"
     ''' <summary>
+    ''' The billing day filter is a day of the month, so its list holds the days 1 to 31; a blank box
+    ''' filters nothing. The screen opens with an empty grid.
+    ''' </summary>
+    Private Sub frmFacturacionTransacc_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        For dia As Integer = 1 To 31
+            cboxDiaFact.Items.Add(dia)
+        Next
+        VerificaDataGrid()
+    End Sub
+
+    ''' <summary>
     ''' Re-reads the screen's state from dgvTransacciones: the count of ticked rows and its label, and
     ''' "Vista previa" and "Seleccionar todos" only while the grid has rows, so an emptied grid cannot
     ''' preview the rows of an earlier list.

@@ -51,6 +51,46 @@ Public Class FacturacionTests
         Return dt.Select(filtro).Sum(Function(r) CDec(r(columna)))
     End Function
 
+    ''' <summary>
+    ''' Runs accion with option 9's proxy sent through a relay on 127.0.0.1:5081 that passes each call
+    ''' on to the server, and returns the request bodies it saw.
+    ''' </summary>
+    Private Function Peticiones(accion As Action) As List(Of String)
+        Dim cuerpos As New List(Of String)
+        Dim servidor As New Uri(fa.ws.Url)
+        Dim relevo As New Net.HttpListener
+        relevo.Prefixes.Add("http://127.0.0.1:5081/")
+        relevo.Start()
+        Task.Run(Sub()
+                     Try
+                         While True
+                             Dim c = relevo.GetContext()
+                             Dim cuerpo = New IO.StreamReader(c.Request.InputStream).ReadToEnd()
+                             SyncLock cuerpos
+                                 cuerpos.Add(cuerpo)
+                             End SyncLock
+                             Using w As New Net.WebClient
+                                 w.Headers("Content-Type") = c.Request.ContentType
+                                 w.Headers("SOAPAction") = c.Request.Headers("SOAPAction")
+                                 Dim r = w.UploadData(New Uri(servidor, c.Request.RawUrl), Text.Encoding.UTF8.GetBytes(cuerpo))
+                                 c.Response.ContentType = w.ResponseHeaders("Content-Type")
+                                 c.Response.OutputStream.Write(r, 0, r.Length)
+                             End Using
+                             c.Response.Close()
+                         End While
+                     Catch ex As Exception When Not relevo.IsListening
+                     End Try
+                 End Sub)
+        fa.ws.Url = "http://127.0.0.1:5081" & servidor.PathAndQuery
+        Try
+            accion()
+        Finally
+            fa.ws.Url = servidor.ToString()
+            relevo.Stop()
+        End Try
+        Return cuerpos
+    End Function
+
     <Fact>
     Public Sub T1_BuscaGrupoMayorPorIdGrupoPorF8YAvisaClienteInexistente()
         Abre()
@@ -87,6 +127,15 @@ Public Class FacturacionTests
     Public Sub T2_ListaConFiltrosYCuentaLasMarcadas()
         Abre()
         Try
+            ' As it opens: billing days 1 to 31, and nothing to preview or tick before a list.
+            Dim dia = UI.Control(Of ComboBox)(ft, "cboxDiaFact")
+            Assert.Equal(Enumerable.Range(1, 31), UI.Ejecuta(Function() dia.Items.Cast(Of Integer).ToList()))
+            Assert.False(UI.Ejecuta(Function() UI.Control(Of Button)(ft, "btnVistaPrevia").Enabled Or Marca("chboxSeleccionar").Enabled))
+            Dim dia15 = Carga(Sub() dia.SelectedItem = 15).Rows.Cast(Of DataRow).Select(Function(r) CInt(r("NoCliente"))).Distinct()
+            Assert.Equal({1001, 1002}, dia15.OrderBy(Function(x) x))
+            Assert.True(UI.Ejecuta(Function() UI.Control(Of Button)(ft, "btnVistaPrevia").Enabled))
+            UI.Ejecuta(Sub() dia.Text = "")
+
             Dim todas = Carga(Sub() Caja("TxtCliente").Text = "1004").Rows.Cast(Of DataRow).ToList()
             Dim ultimo = todas.Max(Function(r) CDate(r("Fecha")).Date)
             Dim lista = Function(t As DataTable) t.Rows.Cast(Of DataRow).Select(Function(r) r("Notransacc") & "-" & r("NoEs"))
@@ -156,8 +205,9 @@ Public Class FacturacionTests
     End Sub
 
     ''' <summary>
-    ''' Moves the listed rows of 1003 and 1004 into a made-up group 12: each group invoice gets only
-    ''' its own lines and totals, and 1003's separate commission leaves group 12's A for a B citing it.
+    ''' Moves the listed rows of 1004 into a made-up group 12 and those of 1003 (commission apart) into
+    ''' group 1 beside 1001 (commission inside): each group invoice gets only its own lines and totals,
+    ''' group 1's A keeps the commission of the rows not billed apart, and 1003's goes to a B citing it.
     ''' </summary>
     <Fact>
     Public Sub VistaPreviaSeparaLineasYTotalesPorGrupo()
@@ -167,22 +217,24 @@ Public Class FacturacionTests
             UI.Ejecuta(Sub()
                            For Each r In dt.Select("NoCliente IN (1003, 1004)")
                                r("bitFacturaGrupo") = True
-                               r("ID_GrupoFact") = 12
-                               r("NombreGrupo") = "GRUPO DOCE"
+                               r("ID_GrupoFact") = If(CInt(r("NoCliente")) = 1003, 1, 12)
+                               r("NombreGrupo") = "GRUPO " & r("ID_GrupoFact")
                            Next
                        End Sub)
             Dim enc = VistaPrevia()
             Dim det = fa.dtFacturasDetalle
+            Assert.NotEqual(0D, Suma(dt, "TotalComision", "NoCliente = 1001"))
             For Each id In {1, 12}
                 Dim g = enc.Select("TipoFact = 2 AND [Cliente/Grupo] = " & id).Single()
-                Dim comision = If(id = 1, Suma(dt, "TotalComision", "ID_GrupoFact = 1"), 0D)
+                Dim comision = Suma(dt, "TotalComision", "ID_GrupoFact = " & id & " AND bitFactComisionSeparado = False")
                 Assert.Equal(Suma(dt, "dblTotal", "ID_GrupoFact = " & id) + comision, CDec(g("dblTotal")))
                 Dim propias = dt.Select("ID_GrupoFact = " & id).Select(Function(r) r("NoEs") & "-" & r("Notransacc")).OrderBy(Function(x) x)
                 Dim lineas = det.Select("strLetraFolio = 'A' AND Folio = '" & g("intFolio") & "'").Select(Function(r) r("NoEs") & "-" & r("Notransac")).OrderBy(Function(x) x)
                 Assert.Equal(propias, lineas)
             Next
             Dim b = enc.Select("strLetraFolio = 'B'").Single()
-            Assert.Equal(enc.Select("[Cliente/Grupo] = 12").Single()("Folio"), b("Referencia"))
+            Assert.Equal(enc.Select("TipoFact = 2 AND [Cliente/Grupo] = 1").Single()("Folio"), b("Referencia"))
+            Assert.Equal(Suma(dt, "TotalComision", "NoCliente = 1003"), CDec(b("dblTotal")))
         Finally
             UI.Cierra(frm)
         End Try
@@ -206,8 +258,13 @@ Public Class FacturacionTests
             Dim a = enc.Select("strLetraFolio = 'A'").Single()
             Dim b = enc.Select("strLetraFolio = 'B'").Single()
 
-            UI.Ejecuta(Sub() UI.Control(Of Button)(fa, "btnFacturar").PerformClick())
+            Dim envios = Peticiones(Sub() UI.Ejecuta(Sub() UI.Control(Of Button)(fa, "btnFacturar").PerformClick())) _
+                .Where(Function(c) c.Contains("InsertEnvioLayout")) _
+                .Select(Function(c) Xml.Linq.XDocument.Parse(c).Descendants().Where(Function(e) e.Name.LocalName = "DatosLayout").Single()) _
+                .Select(Function(d) d.Elements().Single(Function(e) e.Name.LocalName = "strLetraFolio").Value & "-" & d.Elements().Single(Function(e) e.Name.LocalName = "intFolio").Value)
             Assert.Contains("Facturación terminada con exito.", UI.UltimoMensaje())
+            ' 1003's layout is queued for each of its invoices, each under its own letter.
+            Assert.Equal({"A-" & a("intFolio"), "B-" & b("intFolio")}, envios.OrderBy(Function(x) x))
             Assert.DoesNotContain(UI.Mensajes, Function(m) m.StartsWith("Erro"))
             Assert.True(UI.Ejecuta(Function() ft.Visible))
             Assert.Equal({CInt(a("intFolio")), CInt(b("intFolio"))}, {CInt(ft.ws.ObtieneFolio()), CInt(ft.ws.ObtieneFolioB())})

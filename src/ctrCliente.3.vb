@@ -33,16 +33,17 @@ Partial Public Class ctrCliente
             Me.dgCorreos.Columns.Add("ID", "ID")
             Me.dgCorreos.Columns.Add("Correo", "Correo")
             Me.dgCorreos.Columns.Add("Parametro", "Parametro")
-            ' The Tipo cell stores the ID from dtTipoCorreos, and that ID is what is saved as
-            ' intTipoCorreo.
+            ' The Tipo cell stores the Descripcion from dtTipoCorreos as plain text, which is what
+            ' Mono's combo cell keeps when a type is picked (it maps no ValueMember), and
+            ' TipoCorreo turns it into the ID saved as intTipoCorreo.
             Dim combo As DataGridViewComboBoxColumn = New DataGridViewComboBoxColumn()
             combo.Name = "Tipo"
             combo.HeaderText = "Tipo"
 
 
-            combo.DataSource = dtTipoCorreos
-            combo.ValueMember = "ID"
-            combo.DisplayMember = "Descripcion"
+            For Each drTipo As DataRow In dtTipoCorreos.Rows
+                combo.Items.Add(drTipo("Descripcion"))
+            Next
             combo.DisplayStyle = DataGridViewComboBoxDisplayStyle.ComboBox
 
 
@@ -85,6 +86,17 @@ Partial Public Class ctrCliente
     End Sub
 
     ''' <summary>
+    ''' The value in column Resultado of the e-mail type whose column Columna holds Valor: the ID of
+    ''' a Descripcion, or the Descripcion of an ID. Nothing when no type matches.
+    ''' </summary>
+    Private Function TipoCorreo(ByVal Valor As Object, ByVal Columna As String, ByVal Resultado As String) As Object
+        For Each drTipo As DataRow In dtTipoCorreos.Rows
+            If drTipo(Columna).ToString = Convert.ToString(Valor) Then Return drTipo(Resultado)
+        Next
+        Return Nothing
+    End Function
+
+    ''' <summary>
     ''' Rebuilds DatosCorreos2 from the grid and lists in CorreosAEliminar every loaded e-mail whose
     ''' ID no longer appears. For example, loaded IDs {4, 7, 9} and grid IDs {4, 9, 0} give
     ''' CorreosAEliminar = {7}.
@@ -103,7 +115,7 @@ Partial Public Class ctrCliente
                     .intId = IIf(CStr(dr.Cells("ID").Value) = "", 0, dr.Cells("ID").Value)
                     .strCorreo = dr.Cells("Correo").Value
                     .strParametro = dr.Cells("Parametro").Value
-                    .intTipoCorreo = dr.Cells("Tipo").Value
+                    .intTipoCorreo = TipoCorreo(dr.Cells("Tipo").Value, "Descripcion", "ID")
                 End With
 
                 DatosCorreos2.Add(DatosCorreo3)

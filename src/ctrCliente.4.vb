@@ -261,7 +261,7 @@ Partial Public Class ctrCliente
                 resRow.Cells("ID").Value = dat.intId
                 resRow.Cells("Correo").Value = dat.strCorreo
                 resRow.Cells("Parametro").Value = dat.strParametro
-                resRow.Cells("Tipo").Value = dat.intTipoCorreo
+                resRow.Cells("Tipo").Value = TipoCorreo(dat.intTipoCorreo, "ID", "Descripcion")
             Next
         Else
             dgCorreos.Rows.Clear()

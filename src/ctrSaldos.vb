@@ -403,6 +403,8 @@ Public Class ctrSaldos
     ''' </summary>
     Private Sub CargaDatosCliente(ByVal NumeroCliente As Integer)
         ClaveClienteValida = NumeroCliente
+        ' The name is cleared first, so a rejected client fails "Valide el cliente" in Agregar.
+        txtnombre.Text = ""
         Dim Info As New tordaRo.clsObtenSaldoCliente
         Info = ws.ObtenSaldoCliente(NumeroCliente)
         If Info.Nombre = "" Then

@@ -222,9 +222,9 @@ Public Module Almacen
         Return BD.Estaciones.FirstOrDefault(Function(e) e.Clave = clave)
     End Function
 
-    ''' <summary>Full name: company name, or name and surnames.</summary>
+    ''' <summary>Full name: company name, or name and surnames. The program stores "." as a company's surnames.</summary>
     Public Function NombreCompleto(c As ClienteReg) As String
-        Return String.Join(" ", {c.Datos.Nombre, c.Datos.Paterno, c.Datos.Materno}.Where(Function(s) Not String.IsNullOrWhiteSpace(s))).Trim()
+        Return String.Join(" ", {c.Datos.Nombre, c.Datos.Paterno, c.Datos.Materno}.Where(Function(s) Not String.IsNullOrWhiteSpace(s) AndAlso s.Trim() <> ".")).Trim()
     End Function
 
     Public Function Direccion(calle As String, noExt As String, noInt As String, colonia As String) As String

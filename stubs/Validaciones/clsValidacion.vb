@@ -52,7 +52,8 @@ Public Class clsValidacion
                     Return "CURP no válida"
                 End If
             Case "EMAIL"
-                If Not Regex.IsMatch(v, "^[A-Za-z0-9._%+-]+@[A-Za-z0-9-]+(\.[A-Za-z0-9-]+)*\.[A-Za-z]{2,}$") Then
+                ' Optional: the format is checked only when a value is given.
+                If v <> "" AndAlso Not Regex.IsMatch(v, "^[A-Za-z0-9._%+-]+@[A-Za-z0-9-]+(\.[A-Za-z0-9-]+)*\.[A-Za-z]{2,}$") Then
                     Return "Correo electrónico no válido"
                 End If
             Case "CP"

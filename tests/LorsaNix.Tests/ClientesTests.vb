@@ -36,12 +36,24 @@ Public Class ClientesTests
         UI.Ejecuta(Sub() UI.Llama(UI.Control(Of Control)(ctr, nombre), "OnKeyDown", New KeyEventArgs(k)))
     End Sub
 
-    Private Sub AgregaCorreo(correo As String, tipo As Integer)
+    Private Sub AgregaCorreo(correo As String, tipo As String)
+        Dim fila = UI.Ejecuta(Function()
+                                  Dim g = UI.Control(Of DataGridView)(ctr, "dgCorreos")
+                                  Dim r = g.Rows(g.Rows.Add())
+                                  r.Cells("Correo").Value = correo
+                                  Return r.Index
+                              End Function)
+        EligeTipo(fila, tipo)
+    End Sub
+
+    ''' <summary>Picks the e-mail type by name in the row's Tipo combo, as the user does, and leaves the cell.</summary>
+    Private Sub EligeTipo(fila As Integer, tipo As String)
         UI.Ejecuta(Sub()
                        Dim g = UI.Control(Of DataGridView)(ctr, "dgCorreos")
-                       Dim r = g.Rows(g.Rows.Add())
-                       r.Cells("Correo").Value = correo
-                       r.Cells("Tipo").Value = tipo
+                       g.CurrentCell = g.Rows(fila).Cells("Tipo")
+                       g.BeginEdit(True)
+                       CType(g.EditingControl, ComboBox).SelectedItem = tipo
+                       g.EndEdit()
                    End Sub)
     End Sub
 
@@ -92,6 +104,10 @@ Public Class ClientesTests
                        CType(Txt("cmbActividad_CL"), ComboBox).SelectedIndex = 0
                        CType(Txt("cboBoxTipoPago"), ComboBox).SelectedIndex = 1
                        CType(Txt("rbDebito"), RadioButton).Checked = True
+                       ' Each list then loses focus, as when the user moves on, so its binding takes the pick.
+                       For Each nombre In {"cmbTipoIdentificacion_CL", "cmbPais_CL", "cmbActividad_CL", "cboBoxTipoPago"}
+                           UI.Llama(Txt(nombre), "OnValidating", New ComponentModel.CancelEventArgs())
+                       Next
                    End Sub)
     End Sub
 
@@ -104,7 +120,7 @@ Public Class ClientesTests
             Assert.False(Txt("GpDatos").Enabled)
             Assert.Equal(4, UI.Ejecuta(Function() CType(Txt("cboBoxTipoPago"), ComboBox).Items.Count))
             Assert.Equal(3, UI.Ejecuta(Function() CType(Txt("cmbTipoIdentificacion_CL"), ComboBox).Items.Count))
-            Assert.Equal("GENERAL", UI.Ejecuta(Function() CType(UI.Control(Of DataGridView)(ctr, "dgCorreos").Columns("Tipo"), DataGridViewComboBoxColumn).DataSource.Rows(0)("Descripcion")))
+            Assert.Equal("GENERAL", UI.Ejecuta(Function() CType(UI.Control(Of DataGridView)(ctr, "dgCorreos").Columns("Tipo"), DataGridViewComboBoxColumn).Items(0)))
             UI.Boton(frm, "Nuevo")
             Assert.True(CType(Txt("rbFisica"), RadioButton).Checked)
             Assert.True(Txt("GpDatos").Enabled)
@@ -136,12 +152,20 @@ Public Class ClientesTests
         Try
             UI.Boton(frm, "Nuevo")
             LlenaFisica("GOPJ800101AB1")
-            AgregaCorreo("juan@correo.local", 1)
-            AgregaCorreo("saldo.juan@correo.local", 2)
+            AgregaCorreo("juan@correo.local", "GENERAL")
+            AgregaCorreo("saldo.juan@correo.local", "APLICACION DE SALDO")
             Consulta(Guarda())
             Assert.Equal("GOMEZ", Txt("txtApPaterno_cl").Text)
             Assert.Equal("ESTACION CENTRO", Txt("txtEstacion_CL").Text)
-            Assert.Equal({"juan@correo.local/1", "saldo.juan@correo.local/2"}, Correos())
+            Assert.Equal({"juan@correo.local/GENERAL", "saldo.juan@correo.local/APLICACION DE SALDO"}, Correos())
+            ' Edited: the contact e-mail is optional, and a loaded e-mail takes another type.
+            Dim clave = Txt("txtClave").Text
+            Teclea("txtEmail_CL", "")
+            EligeTipo(0, "FACTURACION")
+            Assert.Equal(clave, Guarda())
+            Consulta(clave)
+            Assert.Equal({"juan@correo.local/FACTURACION", "saldo.juan@correo.local/APLICACION DE SALDO"}, Correos())
+            Assert.Equal("", Txt("txtEmail_CL").Text)
             Assert.Empty(UI.Errores)
         Finally
             UI.Cierra(frm)
@@ -164,13 +188,13 @@ Public Class ClientesTests
             UI.Ejecuta(Sub() UI.Llama(Txt("txtRFC_apo"), "OnGotFocus", EventArgs.Empty))
             Assert.StartsWith("LODA750505", Txt("txtRFC_apo").Text)
             Teclea("txtRFC_apo", Txt("txtRFC_apo").Text)
-            AgregaCorreo("contacto@morales.local", 3)
+            AgregaCorreo("contacto@morales.local", "FACTURACION")
             Consulta(Guarda())
             Assert.True(CType(Txt("rbMoral"), RadioButton).Checked)
             Assert.Equal("MORALES Y ASOCIADOS SA DE CV", Txt("txtNombre_CL").Text)
             Assert.Equal("ANA", Txt("txtNombre_Apo").Text)
             Assert.StartsWith("LODA750505", Txt("txtRFC_apo").Text)
-            Assert.Equal({"contacto@morales.local/3"}, Correos())
+            Assert.Equal({"contacto@morales.local/FACTURACION"}, Correos())
         Finally
             UI.Cierra(frm)
         End Try
@@ -212,7 +236,7 @@ Public Class ClientesTests
         Try
             UI.Boton(frm, "Nuevo")
             LlenaFisica("GOPJ800101AB2")
-            AgregaCorreo("juan2@correo.local", 1)
+            AgregaCorreo("juan2@correo.local", "GENERAL")
             UI.Lanza(Sub() UI.Llama(Txt("btnEstacion_CL"), "OnClick", EventArgs.Empty))
             BuscaEnDialogo(2, "norte")
             Assert.Equal("2", Txt("txtCveEstacion_CL").Text)
@@ -246,7 +270,7 @@ Public Class ClientesTests
             LlenaFisica("GOPJ800101AB3")
             UI.Boton(frm, "Guardar")
             Assert.Equal("Debe Registrar por lo menos un Correo", Linea())
-            AgregaCorreo("juan(at)correo", 1)
+            AgregaCorreo("juan(at)correo", "GENERAL")
             UI.Boton(frm, "Guardar")
             Assert.Equal("El correo juan(at)correo tiene Error Reviselo Por favor" & vbCrLf, Linea())
             Teclea("txtCurp_CL", "XYZ")
@@ -266,7 +290,7 @@ Public Class ClientesTests
             UI.Boton(frm, "Nuevo")
             LlenaFisica("GOPJ800101AB4")
             Teclea("txtCveEstacion_CL", "77")
-            AgregaCorreo("juan4@correo.local", 1)
+            AgregaCorreo("juan4@correo.local", "GENERAL")
             UI.Boton(frm, "Guardar")
             Assert.Equal("La estación 77 no existe", Linea())
             Assert.Equal("JUAN", Txt("txtNombre_CL").Text)

@@ -24,9 +24,9 @@ Public Class ReporteExtractorTests
     End Function
 
     ''' <summary>Fills the report's filters (serie A, the last 30 days) and clicks "Mostrar Facturas".</summary>
-    Private Shared Function Lista(frm As frmReporteFacturas, ini As Integer, fin As Integer, Optional estatus As Integer = 0) As DataGridView
+    Private Shared Function Lista(frm As frmReporteFacturas, ini As Integer, fin As Integer, Optional estatus As Integer = 0, Optional serie As String = "A") As DataGridView
         UI.Ejecuta(Sub()
-                       UI.Control(Of ComboBox)(frm, "cboSerie").SelectedIndex = 0
+                       UI.Control(Of ComboBox)(frm, "cboSerie").Text = serie
                        UI.Control(Of ComboBox)(frm, "cboEstatus").SelectedIndex = estatus
                        Txt(frm, "txtRangoFactIni").Text = ini
                        Txt(frm, "txtRangoFactFin").Text = fin
@@ -236,6 +236,15 @@ Public Class ReporteExtractorTests
                 Assert.Equal("A-118", hoja.Cell(2, 1).GetString())
                 Assert.Equal("TOTAL", hoja.Cell(4, 1).GetString())
             End Using
+            ' B-39 (1001's commission) has no lines: its XLSX layout is refused as empty.
+            dgv = Lista(frm, 39, 39, serie:="B")
+            UI.Lanza(Sub() Clic(dgv, 10, 0))
+            Dim dlB = UI.Dialogo(Of frmDescargaLayouts)()
+            Dim gB = UI.Control(Of DataGridView)(dlB, "dgvDescargasLayouts")
+            UI.Ejecuta(Sub() Clic(gB, 6, gB.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells("Extension").Value) = "xlsx").Index))
+            UI.Espera(Function() Not dlB.Visible)
+            Assert.Equal("No existe información para generar el layout.", UI.UltimoMensaje())
+            Assert.False(IO.File.Exists(IO.Path.Combine(Descargas, "Layouts", "EMP010101AB1-B-39.xlsx")))
         Finally
             UI.Cierra(p)
         End Try

@@ -131,9 +131,13 @@ Public Class SaldosPolizasTests
             Assert.Equal("TRANSFERENCIA", Texto(s, "lblDescTipo"))
             Assert.Equal("BANCO NACIONAL", Texto(s, "lblNomBanco"))
             Assert.Equal("BANCO NACIONAL CTA EMPRESA|12345678", Texto(s, "lblNomBancoDep"))
-            Linea(s, "501", "5000", "S2-" & Now.Ticks, "100")
-            Escribe(T(Of TextBox)(s, "txtClave"), "503")
+            ' 501 fixed the RFC: 503 is rejected and its line is refused, not added under 501's name.
+            Linea(s, "503", "5000", "S2-" & Now.Ticks, "100")
             Assert.Equal("El cliente no pertenece al grupo que esta agregando", UI.UltimoMensaje())
+            Assert.Equal("Valide el cliente", Msg(frm))
+            Assert.Equal(0, Filas(T(Of DataGridView)(s, "dgResumen")))
+            Linea(s, "501", "5000", "S2-" & Now.Ticks, "100")
+            Assert.Equal(1, Filas(T(Of DataGridView)(s, "dgResumen")))
         Finally
             UI.Cierra(frm)
         End Try

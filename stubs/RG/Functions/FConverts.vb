@@ -11,7 +11,8 @@ Namespace Functions
             Using sr As New StringReader(Xml)
                 ds.ReadXml(sr)
             End Using
-            Return ds.Tables(Indice)
+            ' A document without rows reads as no table: an empty one is returned.
+            Return If(Indice < ds.Tables.Count, ds.Tables(Indice), New DataTable)
         End Function
     End Class
 End Namespace

@@ -583,13 +583,17 @@ Partial Public Class ctrCliente
                 If Res.Hay_Error Then MensajesErrores &= (vbCrLf & Res.Mensaje)
             End If
             backGuardando.ReportProgress(40)
-            ' Only DatosCorreos2 is sent here. The e-mails loaded into DatosCorreos and the ids in
-            ' CorreosAEliminar are not touched by this method.
+            ' DatosCorreos2 is sent here, then every id in CorreosAEliminar (the loaded e-mails the
+            ' user removed from the grid) is deleted.
             For Each dat As clsDatosCorreo In DatosCorreos2
                 dat.intCliente = CodigoCl
                 ' A missing parametro is sent as an empty string instead of Nothing.
                 If dat.strParametro Is Nothing Then dat.strParametro = ""
                 Res = wsUG.Correo(dat)
+                If Res.Hay_Error Then MensajesErrores &= (vbCrLf & Res.Mensaje)
+            Next
+            For Each IdCorreo As Integer In CorreosAEliminar
+                Res = wsUG.BorraCorreo(IdCorreo)
                 If Res.Hay_Error Then MensajesErrores &= (vbCrLf & Res.Mensaje)
             Next
             If Not MensajesErrores = "" Then

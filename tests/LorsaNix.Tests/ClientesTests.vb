@@ -201,6 +201,25 @@ Public Class ClientesTests
     End Sub
 
     <Fact>
+    Public Sub C9_EditaEmpresaSembradaYBorraUnCorreo()
+        Abre()
+        Try
+            Consulta("501")
+            Assert.Equal({"saldos@transvalle.local/APLICACION DE SALDO", "contacto@transvalle.local/GENERAL"}, Correos())
+            ' The representative comes from the server; the user only removes the contact e-mail's row.
+            UI.Ejecuta(Sub()
+                           Dim g = UI.Control(Of DataGridView)(ctr, "dgCorreos")
+                           g.Rows.Remove(g.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells("Correo").Value) = "contacto@transvalle.local"))
+                       End Sub)
+            Assert.Equal("501", Guarda())
+            Consulta("501")
+            Assert.Equal({"saldos@transvalle.local/APLICACION DE SALDO"}, Correos())
+        Finally
+            UI.Cierra(frm)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub C5_RfcExistenteLlenaElNuevo()
         Abre()
         Try

@@ -186,6 +186,9 @@ Public Module Almacen
     Public BD As New BaseDatos
     ''' <summary>Clave of the customer last saved by Cliente(); Anexo and Apoderado attach to it.</summary>
     Public UltimoCliente As Integer
+    ''' <summary>Last e-mail id handed out. Ids are never reused, as with an identity column: the
+    ''' program saves the grid's new e-mails before it deletes the removed ones by id.</summary>
+    Public UltimoCorreo As Integer
 
 #Region "Carga"
 

@@ -588,7 +588,8 @@ Public Class Service1
         If Almacen.BuscaCliente(d.intCliente) Is Nothing Then Return Resultado(0, "El cliente " & d.intCliente & " no existe", True)
         If String.IsNullOrWhiteSpace(d.strCorreo) Then Return Resultado(0, "El correo está vacío", True)
         If d.intId = 0 Then
-            d.intId = NuevoId(BD.Correos.Select(Function(x) x.intId))
+            UltimoCorreo = Math.Max(UltimoCorreo + 1, NuevoId(BD.Correos.Select(Function(x) x.intId)))
+            d.intId = UltimoCorreo
             BD.Correos.Add(d)
         Else
             Dim i As Integer = BD.Correos.FindIndex(Function(x) x.intId = d.intId)

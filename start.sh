@@ -10,7 +10,7 @@ export LORSANIX_CORREOS="${LORSANIX_CORREOS:-/tmp/lorsanix-correos}"
 pids=()
 trap 'kill "${pids[@]}" 2>/dev/null || true' EXIT
 if [ -z "${DISPLAY:-}" ]; then
-  Xvfb :98 -screen 0 1280x1024x24 -nolisten tcp & pids+=($!)
+  Xvfb :98 -screen 0 1280x1024x24 -nolisten tcp -noreset & pids+=($!)
   export DISPLAY=:98
 fi
 (cd stubs/Servicios && Logging__LogLevel__Default=Warning exec dotnet bin/Debug/net10.0/Servicios.dll --urls http://127.0.0.1:5080 --smtp-port 2525 --correos "$LORSANIX_CORREOS") & pids+=($!)

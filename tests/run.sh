@@ -15,8 +15,10 @@ for _ in $(seq 60); do
   curl -sf -o /dev/null "http://127.0.0.1:5080/wsPELRERA/Service1.asmx?wsdl" && break
   sleep 1
 done
+# -noreset: an X server that resets when a client leaves it empty can refuse the connection Mono's
+# WinForms opens at start ("Could not open display", seen under load).
 if [ -z "${DISPLAY:-}" ]; then
-  xvfb-run -a -s "-screen 0 1280x1024x24" dotnet test tests/LorsaNix.Tests/LorsaNix.Tests.vbproj --no-build "$@" -- RunConfiguration.DisableAppDomain=true
+  xvfb-run -a -s "-screen 0 1280x1024x24 -noreset" dotnet test tests/LorsaNix.Tests/LorsaNix.Tests.vbproj --no-build "$@" -- RunConfiguration.DisableAppDomain=true
 else
   dotnet test tests/LorsaNix.Tests/LorsaNix.Tests.vbproj --no-build "$@" -- RunConfiguration.DisableAppDomain=true
 fi

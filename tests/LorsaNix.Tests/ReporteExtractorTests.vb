@@ -302,8 +302,9 @@ Public Class ReporteExtractorTests
             Assert.Contains("Folio=""121""", zip("EMP010101AB1-A-121.xml"))
             rango(900000, 900001)
             UI.Espera(Function() mensaje.Text = "No existen facturas para descargar")
-            ' Cancelar as soon as the extraction has started: with 100 invoices fetched one by one
+            ' Cancelar when the first file is reported saved: with 100 invoices fetched one by one
             ' the worker is still downloading when the click arrives, and it stops between files.
+            ' (Waiting for the button instead could miss it under load: the worker may finish first.)
             Dim ws As New tordaRo.Service1
             Dim primero = NuevaFactura(ws)
             Dim ultimo = primero
@@ -313,14 +314,16 @@ Public Class ReporteExtractorTests
             For f = primero To ultimo
                 IO.File.Delete(Descargas & "EMP010101AB1-A-" & f & ".zip")
             Next
+            Dim bw = CType(UI.Campo(ex, "BackgroundWorker1"), ComponentModel.BackgroundWorker)
+            Dim alGuardar As ComponentModel.ProgressChangedEventHandler =
+                Sub(s, e)
+                    If e.ProgressPercentage = 2 Then
+                        RemoveHandler bw.ProgressChanged, alGuardar
+                        UI.Control(Of Button)(ex, "btnCancelar").PerformClick()
+                    End If
+                End Sub
+            AddHandler bw.ProgressChanged, alGuardar
             rango(primero, ultimo)
-            UI.Ejecuta(Sub()
-                           Dim cancelar = UI.Control(Of Button)(ex, "btnCancelar")
-                           While Not cancelar.Enabled
-                               Application.DoEvents()
-                           End While
-                           cancelar.PerformClick()
-                       End Sub)
             UI.Espera(Function() mensaje.Text = "Descarga cancelada por el usuario")
             Assert.True(Enumerable.Range(primero, 100).Count(Function(f) IO.File.Exists(Descargas & "EMP010101AB1-A-" & f & ".zip")) < 100)
             Assert.Empty(UI.Errores)

@@ -39,24 +39,34 @@ Public Module UI
         If hilo IsNot Nothing Then Return
         Ajustes()
         Dim listo As New ManualResetEvent(False)
+        Dim fallo As Exception = Nothing
         hilo = New Thread(Sub()
                               AddHandler Application.ThreadException, Sub(s, e)
                                                                           SyncLock Errores
                                                                               Errores.Add(e.Exception)
                                                                           End SyncLock
                                                                       End Sub
-                              ancla = New Form
-                              Dim h = ancla.Handle
-                              Dim vigia As New Windows.Forms.Timer With {.Interval = 150}
-                              AddHandler vigia.Tick, AddressOf Vigila
-                              vigia.Start()
+                              Try
+                                  ancla = New Form
+                                  Dim h = ancla.Handle
+                                  Dim vigia As New Windows.Forms.Timer With {.Interval = 150}
+                                  AddHandler vigia.Tick, AddressOf Vigila
+                                  vigia.Start()
+                              Catch ex As Exception
+                                  fallo = ex
+                              End Try
                               listo.Set()
-                              Application.Run()
+                              If fallo Is Nothing Then Application.Run()
                           End Sub)
         hilo.SetApartmentState(ApartmentState.STA)
         hilo.IsBackground = True
         hilo.Start()
         listo.WaitOne()
+        ' The test host swallows a thread's unhandled exception, so a failed start is raised here.
+        If fallo IsNot Nothing Then
+            hilo = Nothing
+            Throw New InvalidOperationException("El hilo de la interfaz no arrancó", fallo)
+        End If
     End Sub
 
     ''' <summary>Answers each open message box (MessageBox, the success dialog) with the next queued answer, OK by default.</summary>

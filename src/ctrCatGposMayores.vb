@@ -24,6 +24,7 @@ Public Class ctrCatGposMayores
         If frm.ShowDialog = Windows.Forms.DialogResult.OK Then
             LlenarGrid()
         End If
+        frm.Dispose()
     End Sub
 
     Sub LlenarGrid()
@@ -34,7 +35,7 @@ Public Class ctrCatGposMayores
             ' columns bind by DataPropertyName.
             dgvGruposMayores.DataSource = dt
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -72,6 +73,7 @@ Public Class ctrCatGposMayores
                 If frm.ShowDialog = Windows.Forms.DialogResult.OK Then
                     LlenarGrid()
                 End If
+                frm.Dispose()
             Case 15
                 'Agregar Grupos de Facturación a Grupos Mayores
                 Dim frm As New frmAddGposFactGposMayor(row.Cells(0).Value, row.Cells(1).Value)
@@ -79,6 +81,7 @@ Public Class ctrCatGposMayores
                 ' The dialog result is ignored, so the grid is not reloaded after assigning
                 ' billing groups.
                 frm.ShowDialog()
+                frm.Dispose()
         End Select
 
     End Sub

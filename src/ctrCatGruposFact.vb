@@ -33,7 +33,7 @@ Public Class ctrCatGruposFact
             ' and the table's column names must match them.
             dgvGruposFact.DataSource = dt
         Catch ex As Exception
-
+            MessageBox.Show("Error al cargar los grupos de facturación: " & ex.Message, "Grupos de facturación", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 

@@ -25,8 +25,8 @@ Partial Public Class ctrCliente
 
             ' Each call to Inicio adds another set of columns to dgCorreos.
             dtTipoCorreos = New DataTable
-            ' The control must sit on frmPrincipal. Otherwise this cast throws, and the empty
-            ' Catch skips the rest of the block, leaving the e-mail grid without columns.
+            ' The control must sit on frmPrincipal. Otherwise this cast throws, and the Catch
+            ' reports the error and skips the rest of the block, leaving the e-mail grid without columns.
             dtTipoCorreos = DirectCast(Me.ParentForm, frmPrincipal).Convertir_A_Datatable(wsUG.ConsultasTiposCorreos)
             ' These column names are the keys that ObtenerCorreos reads the cells by, and that the
             ' Select Case below matches on.
@@ -69,7 +69,7 @@ Partial Public Class ctrCliente
                 End Select
             Next
         Catch ex As Exception
-
+            RaiseEvent Mensaje(ex.Message)
         End Try
 
         Me.Show()

@@ -416,6 +416,10 @@ Partial Public Class ctrCliente
     Private Sub BuscaClienteRFC(ByVal RFC As String)
 
         Dim dat As clsResultadoBusqueda = wsUG.ConsultaClienteRFC(RFC)
+        If dat.DatosCliente Is Nothing Then
+            RaiseEvent Mensaje("El Cliente No Existe")
+            Return
+        End If
         Me.txtNombre_CL.Text = dat.DatosCliente.Nombre
         Me.txtApPaterno_cl.Text = dat.DatosCliente.Paterno
         Me.txtApMaterno_cl.Text = dat.DatosCliente.Materno
@@ -451,8 +455,9 @@ Partial Public Class ctrCliente
         Me.txtCurp_apo.Text = dat.DatosApoderado.strCurp
         Me.txtNumID_apo.Text = dat.DatosApoderado.strNumeroIdentificacion
         Me.txtAut_apo.Text = dat.DatosApoderado.strAutoridadIdentificacion
-        ' Setting Value throws if the fetched date is outside the picker's MinDate/MaxDate range.
-        Me.dtp_apo.Value = dat.DatosApoderado.datFechaNac
+        ' A fetched date below the picker's MinDate, such as an unset one, is skipped. Setting
+        ' Value still throws if the date is above MaxDate.
+        If dat.DatosApoderado.datFechaNac >= Me.dtp_apo.MinDate Then Me.dtp_apo.Value = dat.DatosApoderado.datFechaNac
         Me.cmbTipoIdentificacion_apo.SelectedValue = dat.DatosApoderado.strTipoIdentificacion
 
         DatosCliente.Nombre = dat.DatosCliente.Nombre
@@ -490,7 +495,7 @@ Partial Public Class ctrCliente
         DatosApoderado.strCurp = dat.DatosApoderado.strCurp
         DatosApoderado.strNumeroIdentificacion = dat.DatosApoderado.strNumeroIdentificacion
         DatosApoderado.strAutoridadIdentificacion = dat.DatosApoderado.strAutoridadIdentificacion
-        DatosApoderado.datFechaNac = dat.DatosApoderado.datFechaNac
+        If dat.DatosApoderado.datFechaNac >= Me.dtp_apo.MinDate Then DatosApoderado.datFechaNac = dat.DatosApoderado.datFechaNac
         DatosApoderado.strTipoIdentificacion = dat.DatosApoderado.strTipoIdentificacion
     End Sub
     ''' <summary>
@@ -556,7 +561,7 @@ Partial Public Class ctrCliente
         MensajesErrores = ""
         Dim DatosUs As clsDatosUsuario = wsUG.ConsultaDatosUsuario(_Usuario, EmpresaSel)
         DatosCliente.NoClient = 0
-        DatosCliente.Password = "1234"
+        If String.IsNullOrEmpty(DatosCliente.Password) Then DatosCliente.Password = "1234"
         DatosCliente.Usuario = DatosUs.Clave
         DatosCliente.Zona = DatosUs.Zona
 

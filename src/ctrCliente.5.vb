@@ -46,7 +46,7 @@ Partial Public Class ctrCliente
                 End If
             End If
         Catch ex As Exception
-
+            RaiseEvent Mensaje(ex.Message)
         End Try
     End Sub
 
@@ -57,7 +57,11 @@ Partial Public Class ctrCliente
     Private Sub txtRFC_apo_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtRFC_apo.GotFocus
         ' Each time the field gets focus, the web service is queried with the current names and
         ' date. The result replaces whatever was typed.
-        txtRFC_apo.Text = Trim(wsUG.ObtieneRFC(txtNombre_Apo.Text, txtApP_apo.Text, txtApM_apo.Text, dtp_apo.Value))
+        Try
+            txtRFC_apo.Text = Trim(wsUG.ObtieneRFC(txtNombre_Apo.Text, txtApP_apo.Text, txtApM_apo.Text, dtp_apo.Value))
+        Catch ex As Exception
+            RaiseEvent Mensaje(ex.Message)
+        End Try
     End Sub
 
 #End Region

@@ -69,8 +69,8 @@ Public Class frmDescargaLayouts
                 Case "xlsx"
                     Dim xmlExcel As String = "<xlsx>" & ws.GeneraLayoutXLSX(Serie, Folio, Procedimiento, ext) & "</xlsx>"
                     dt = RG.Functions.FConverts.XmltoDT(xmlExcel, 0)
-                    ' A single row counts as no data here, while the text branch saves one row.
-                    If dt.Rows.Count > 1 Then
+                    ' A single row is saved here, as in the text branch.
+                    If dt.Rows.Count > 0 Then
                         Dim wbook As New ClosedXML.Excel.XLWorkbook
                         wbook.Worksheets.Add(dt, "Layout")
                         wbook.SaveAs(rutaGuardar & PELRERA & "-" & Serie & "-" & Folio & "." & ext)

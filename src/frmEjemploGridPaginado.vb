@@ -1,8 +1,9 @@
 Public Class frmEjemploGridPaginado
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        ' CInt throws InvalidCastException when the combo text is empty or not numeric.
-        GridPaginado1.SeleccionaPagina(CInt(ComboBox1.Text))
+        ' The page is only selected when the combo text is a valid number.
+        Dim pagina As Integer
+        If Integer.TryParse(ComboBox1.Text, pagina) Then GridPaginado1.SeleccionaPagina(pagina)
     End Sub
 
     Private Sub frmEjemploGridPaginado_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

@@ -43,7 +43,7 @@ Public Class frmExtractor
 
     Private Sub btnCancelar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancelar.Click
         BackgroundWorker1.CancelAsync()
-        btnDescarga.Enabled = True
+        btnDescarga.Enabled = False
         btnCancelar.Enabled = False
     End Sub
 
@@ -76,6 +76,7 @@ Public Class frmExtractor
         Catch ex As Exception
             message = ex.Message
             BackgroundWorker1.ReportProgress(4)
+            Exit Sub
         End Try
         Try
 #Region "descarga ZIP"
@@ -124,6 +125,10 @@ Public Class frmExtractor
                 lblMensaje.Text = "Cargando información..."
             Case 4
                 lblMensaje.Text = "Error al cargar información: " & message
+                Timer1.Enabled = False
+                btnDescarga.Enabled = True
+                btnCancelar.Enabled = False
+                Reiniciar()
             Case 1
                 Timer1.Enabled = True
                 lblMensaje.Text = "Iniciando descarga... "
@@ -149,9 +154,15 @@ Public Class frmExtractor
                 ProgressBar1.Value = 0
                 lblMensaje.Text = "Descarga cancelada por el usuario"
                 Timer1.Enabled = False
+                btnDescarga.Enabled = True
+                btnCancelar.Enabled = False
                 Reiniciar()
             Case 8
                 lblMensaje.Text = "Ocurrio un error durante la descarga: " & message
+                Timer1.Enabled = False
+                btnDescarga.Enabled = True
+                btnCancelar.Enabled = False
+                Reiniciar()
         End Select
     End Sub
 
@@ -184,14 +195,10 @@ Public Class frmExtractor
         If txtFolioFin.Text = 0 Then
             txtFolioFin.BackColor = Color.Red
             val = False
-        Else
-            val = True
         End If
         If txtFolioInicio.Text = 0 Then
             txtFolioInicio.BackColor = Color.Red
             val = False
-        Else
-            val = True
         End If
         Return val
     End Function
@@ -231,7 +238,7 @@ Public Class frmExtractor
         If txtCliente.Text = "" Then
             txtCliente.Text = 0
         End If
-        If txtCliente.Text = 0 Then
+        If Val(txtCliente.Text) = 0 Then
             Exit Sub
         End If
         Try
@@ -246,7 +253,8 @@ Public Class frmExtractor
                 txtCliente.Text = dt.Rows(0)(0).ToString()
             End If
         Catch ex As Exception
-
+            txtClienteRo.Text = ""
+            MessageBox.Show("Error al consultar el cliente: " & ex.Message)
         End Try
     End Sub
 
@@ -254,7 +262,7 @@ Public Class frmExtractor
         If txtGpo.Text = "" Then
             txtGpo.Text = 0
         End If
-        If txtGpo.Text = 0 Then
+        If Val(txtGpo.Text) = 0 Then
             Exit Sub
         End If
         Try
@@ -267,7 +275,8 @@ Public Class frmExtractor
                 txtGpo.Text = dt.Rows(0)(0).ToString()
             End If
         Catch ex As Exception
-
+            txtGpoRo.Text = ""
+            MessageBox.Show("Error al consultar el grupo: " & ex.Message)
         End Try
     End Sub
 End Class

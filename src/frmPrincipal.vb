@@ -19,6 +19,7 @@ Partial Public Class frmPrincipal
     Private _Tipo As Integer
     Private _Empresa As Integer
     Private _BuscaEmpresa As Boolean
+    Private _Pendiente As Boolean
     ''' <summary>
     ''' The screen controls are created once with the form and reused when options change, so each
     ''' one keeps its state between visits. WithEvents lets the Handles clauses below receive their
@@ -64,7 +65,8 @@ Partial Public Class frmPrincipal
 
         ' When PELRERA.xml is missing, a default configuration is written and read back, so cfg
         ' matches the stored file. If the save fails, the in-memory default is kept. Any error
-        ' here is swallowed, and later report paths depend on cfg being set.
+        ' here is shown, and if cfg is still unset the default is used, since later report
+        ' paths depend on cfg being set.
         Try
             If File.Exists(RutaXml) Then
                 cfg = ObtieneConfiguracion(Of Config)(RutaXml)
@@ -76,8 +78,13 @@ Partial Public Class frmPrincipal
                 End If
             End If
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Configuracion")
 
         End Try
+        If cfg Is Nothing Then
+            cfg = New Config
+            cfg.RutaReportes = "C:\GalnodorSystem\Reportes\"
+        End If
         ' The catalogs are fetched once at load and kept for the session. Changes made on the
         ' server later are not seen until the next start.
         dtTiposIdentificacion = Catalogos(wsFactura.Catalogos.Identificaciones)
@@ -173,22 +180,32 @@ Partial Public Class frmPrincipal
     ''' Runs on the UI thread, so the search form can be updated here.
     ''' </summary>
     Private Sub BackgroundWorker1_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles backBusqueda.RunWorkerCompleted
+        If _Pendiente Then
+            _Pendiente = False
+            backBusqueda.RunWorkerAsync()
+            Return
+        End If
+        If e.Error IsNot Nothing Then
+            MsgBox(e.Error.Message, MsgBoxStyle.Critical, "Busqueda")
+        End If
         busqueda.Datos = dtB
         busqueda.Cargando = False
     End Sub
 
     ''' <summary>
     ''' The filter is always stored. A new search starts only when the worker is idle; while one is
-    ''' running, this request starts nothing and the running search supplies the results.
+    ''' running, this request is marked pending and runs when the current search completes.
     ''' </summary>
     Private Sub busqueda_Buscar(Filtro As String, Tipo As Integer) Handles busqueda.Buscar
         _Texto = ""
         _Tipo = 0
         _Texto = Filtro
         _Tipo = Tipo
+        busqueda.Cargando = True
         If Not backBusqueda.IsBusy Then
-            busqueda.Cargando = True
             backBusqueda.RunWorkerAsync()
+        Else
+            _Pendiente = True
         End If
     End Sub
 
@@ -200,6 +217,7 @@ Partial Public Class frmPrincipal
         _BuscaEmpresa = False
         ' A new search form is created on each call. Assigning it to the WithEvents field attaches
         ' busqueda_Buscar to the new instance.
+        If busqueda IsNot Nothing Then busqueda.Dispose()
         busqueda = New RG.Controls.frmBuscar
         busqueda.FiltroActivos = False
         Dim filtros As New List(Of String)
@@ -634,6 +652,7 @@ Partial Public Class frmPrincipal
     ''' </summary>
     Private Sub DatosClientes_BuscarEmpresa(NoEmpresa As Integer) Handles DatosClientes.BuscarEmpresa
         _BuscaEmpresa = True
+        If busqueda IsNot Nothing Then busqueda.Dispose()
         busqueda = New RG.Controls.frmBuscar
         busqueda.FiltroActivos = False
         Dim filtros As New List(Of String)
@@ -728,6 +747,7 @@ Partial Public Class frmPrincipal
             Dim Correo As New MailMessage
             Dim smtp As New SmtpClient
             Dim att As New Attachment(NombreArchivo)
+            Try
             Dim cfg As clsConfigCorreo = ws.ObtieneConfiguracionCorreo(1)
             smtp.Credentials = New System.Net.NetworkCredential(cfg.strDirCorreo, cfg.strPassCorreo)
             smtp.Host = cfg.strHostCorreo
@@ -756,11 +776,13 @@ Partial Public Class frmPrincipal
             Correo.Attachments.Add(att)
             smtp.Send(Correo)
 
-            ' Disposing the attachment and the message closes the handle on the PDF. EnviaCorreo
-            ' can then delete the file once this returns.
-            att.Dispose()
-            Correo.Dispose()
-            smtp.Dispose()
+            Finally
+                ' Disposing the attachment and the message closes the handle on the PDF. EnviaCorreo
+                ' can then delete the file once this returns.
+                att.Dispose()
+                Correo.Dispose()
+                smtp.Dispose()
+            End Try
             Return True
         End If
         Return False

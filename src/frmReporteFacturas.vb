@@ -267,10 +267,15 @@ Public Class frmReporteFacturas
             ws.CancelarFactura(LetraFolio, intFactura)
         Catch ex As Exception
             MessageBox.Show(ex.Message)
+            e.Cancel = True
         End Try
     End Sub
     Private Sub backCancelacionFactura_RunWorkerCompleted(ByVal sender As System.Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles backCancelacionFactura.RunWorkerCompleted
-        frmWait.Cerrar()
+        If e.Cancelled Then
+            frmWait.DialogResult = Windows.Forms.DialogResult.Cancel
+        Else
+            frmWait.Cerrar()
+        End If
     End Sub
     Private Sub txtCliente_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtCliente.LostFocus
         If txtCliente.Text = "" Then
@@ -384,12 +389,14 @@ Public Class frmReporteFacturas
                     dtB = Tools.Tools.ConvertToDataTable(ws.BusquedaClientes(_Texto))
             End Select
         Catch ex As Exception
+            dtB = dtB.Clone()
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
     Private Sub backBusqueda_RunWorkerCompleted(ByVal sender As System.Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles backBusqueda.RunWorkerCompleted
         Try
-            ' DoWork swallows errors, so dtB may still hold the previous results.
+            ' When the search fails, DoWork leaves dtB with no rows.
             busqueda.Datos = dtB
         Catch ex As Exception
         End Try

@@ -67,8 +67,8 @@ Module modGlobal
         For Each prop As PropertyInfo In propiedades
             col = New DataColumn
             col.ColumnName = prop.Name
-            ' DataColumn.DataType rejects Nullable property types with NotSupportedException.
-            col.DataType = prop.PropertyType
+            ' DataColumn.DataType rejects Nullable property types, so the underlying type is used.
+            col.DataType = If(Nullable.GetUnderlyingType(prop.PropertyType), prop.PropertyType)
             dt.Columns.Add(col)
         Next
 
@@ -81,7 +81,7 @@ Module modGlobal
         For Each prop As PropertyInfo In Propiedades
             ' Indexed properties throw TargetParameterCountException, since no index arguments are
             ' passed.
-            dr(prop.Name) = prop.GetValue(obj, Nothing)
+            dr(prop.Name) = If(prop.GetValue(obj, Nothing), DBNull.Value)
         Next
         dt.Rows.Add(dr)
     End Sub

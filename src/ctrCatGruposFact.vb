@@ -23,6 +23,7 @@ Public Class ctrCatGruposFact
         If frmAddGrupoFact.ShowDialog() = Windows.Forms.DialogResult.OK Then
             LlenarGrid()
         End If
+        frmAddGrupoFact.Dispose()
     End Sub
 
     Public Sub LlenarGrid()
@@ -77,6 +78,7 @@ Public Class ctrCatGruposFact
                 If frmEditGrupoFact.ShowDialog() = Windows.Forms.DialogResult.OK Then
                     LlenarGrid()
                 End If
+                frmEditGrupoFact.Dispose()
             Case 18
                 ' Arguments are ID_GrupoFact, CtaMaestra and Nombre, in that order.
                 Dim frmAddctas As New frmAddCtasGpoFact(selectedRow.Cells(0).Value, selectedRow.Cells(17).Value, selectedRow.Cells(1).Value)
@@ -84,6 +86,7 @@ Public Class ctrCatGruposFact
                 If frmAddctas.ShowDialog() = Windows.Forms.DialogResult.OK Then
                     LlenarGrid()
                 End If
+                frmAddctas.Dispose()
 
         End Select
     End Sub

@@ -27,6 +27,7 @@ Public Class ctrCatLayouts
         If (frmAL.ShowDialog() = Windows.Forms.DialogResult.OK) Then
             LlenarGrid()
         End If
+        frmAL.Dispose()
     End Sub
 
     Private Sub dgvLayouts_Click(sender As Object, e As DataGridViewCellEventArgs) Handles dgvLayouts.CellContentClick
@@ -43,6 +44,7 @@ Public Class ctrCatLayouts
                 Dim frmAsigCtaUG As New frmAsignarCtasUGLayout(CType(dgvRow.Cells(0).Value, Integer), CType(dgvRow.Cells(1).Value, String))
                 frmAsigCtaUG.ws = ws
                 frmAsigCtaUG.ShowDialog()
+                frmAsigCtaUG.Dispose()
             Case 7
                 Dim LayoutObt As New tordaRo.PELRERA_ObtieneLayouts
                 With LayoutObt
@@ -59,6 +61,7 @@ Public Class ctrCatLayouts
                 If (frmML.ShowDialog() = DialogResult.OK) Then
                     LlenarGrid()
                 End If
+                frmML.Dispose()
         End Select
 
 

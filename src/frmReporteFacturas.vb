@@ -215,6 +215,7 @@ Public Class frmReporteFacturas
                             Dim m As New MessageBoxSucces("Cancelación de la factura " & LetraFolio & "-" & intFactura & vbNewLine & "realizada exitosamente.")
                             m.StartPosition = FormStartPosition.CenterParent
                             m.ShowDialog()
+                            m.Dispose()
                             ' Reloading with the same filters refreshes the row's status and
                             ' colour.
                             LlenarGrid()
@@ -241,6 +242,7 @@ Public Class frmReporteFacturas
                     .Cliente = Cliente
                     .StartPosition = FormStartPosition.CenterParent
                     .ShowDialog()
+                    .Dispose()
                 End With
 
             End If

@@ -97,6 +97,7 @@ Public Class PolizasAfiliados
         Return dtaux
     End Function
     Private Sub Buscar(ByVal CampoRetorno As String, ByVal ColumnaEsconder As String, ByVal Filtros As List(Of String))
+        If Me.Busqueda IsNot Nothing Then Me.Busqueda.Dispose()
         Me.Busqueda = New RG.Controls.frmBuscar
 
         Me.Busqueda.Filtros = Filtros

@@ -383,6 +383,7 @@ Public Class ctrSaldos
         Return New DataTable
     End Function
     Private Sub Buscar(ByVal Filtros As List(Of String), ByVal CampoRetorno As String, ByVal Tipo As Integer, ByVal ColumnaEsconder As String)
+        If Busqueda IsNot Nothing Then Busqueda.Dispose()
         Busqueda = New frmBuscar
         Busqueda.FiltroActivos = False
         Busqueda.Filtros = Filtros

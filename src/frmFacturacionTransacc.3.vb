@@ -226,6 +226,7 @@ Partial Public Class frmFacturacionTransacc
     ''' _TipoBusqeda must be set before this call because backBusqueda_DoWork reads it too.
     ''' </summary>
     Private Sub Busquedas()
+        If busqueda IsNot Nothing Then busqueda.Dispose()
         busqueda = New RG.Controls.frmBuscar
         busqueda.FiltroActivos = False
         Dim filtros As New List(Of String)

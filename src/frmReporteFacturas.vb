@@ -338,6 +338,7 @@ Public Class frmReporteFacturas
     ''' call because backBusqueda_DoWork reads it too.
     ''' </summary>
     Private Sub Busquedas()
+        If busqueda IsNot Nothing Then busqueda.Dispose()
         busqueda = New RG.Controls.frmBuscar
         busqueda.FiltroActivos = False
         Dim filtros As New List(Of String)

@@ -243,9 +243,11 @@ Partial Public Class frmFacturacionTransacc
 
     Private Sub busqueda_Buscar(ByVal Filtro As String, ByVal Tipo As Integer) Handles busqueda.Buscar
         _Texto = Filtro
+        busqueda.Cargando = True
         If backBusqueda.IsBusy = False Then
-            busqueda.Cargando = True
             backBusqueda.RunWorkerAsync()
+        Else
+            _Pendiente = True
         End If
     End Sub
 
@@ -260,10 +262,17 @@ Partial Public Class frmFacturacionTransacc
                     dtB = ConvertToDataTable(ws.BusquedaClientes(_Texto))
             End Select
         Catch ex As Exception
+            dtB = dtB.Clone()
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
     Private Sub backBusqueda_RunWorkerCompleted(ByVal sender As System.Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles backBusqueda.RunWorkerCompleted
+        If _Pendiente Then
+            _Pendiente = False
+            backBusqueda.RunWorkerAsync()
+            Return
+        End If
         busqueda.Datos = dtB
         busqueda.Cargando = False
     End Sub

@@ -103,6 +103,7 @@ Partial Public Class frmFacturacionTransacc
     Dim datos As tordaRo.PELRERA_Sel_TransaccXFactParam
     Dim _Texto As String
     Dim _TipoBusqeda As Integer
+    Dim _Pendiente As Boolean
     Dim dtTransacc As New DataTable
     Dim dtB As New DataTable
     Dim dtGroup As New DataTable

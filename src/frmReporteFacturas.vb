@@ -15,6 +15,7 @@ Public Class frmReporteFacturas
     'Busqueda
     Private _Texto As String
     Private _TipoBusqeda As Integer
+    Private _Pendiente As Boolean
     Dim dtB As New DataTable
 
     Private Sub frmReporteFacturas_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -376,11 +377,13 @@ Public Class frmReporteFacturas
     End Sub
     Private Sub busqueda_Buscar(ByVal Filtro As String, ByVal Tipo As Integer) Handles busqueda.Buscar
         _Texto = Filtro
-        ' A Buscar event while a search is running is dropped. _Texto is still updated, but the
-        ' running search keeps the older text.
+        ' A Buscar event while a search is running is marked pending and runs, with the newest
+        ' text, when that search completes.
+        busqueda.Cargando = True
         If backBusqueda.IsBusy = False Then
-            busqueda.Cargando = True
             backBusqueda.RunWorkerAsync()
+        Else
+            _Pendiente = True
         End If
     End Sub
     Private Sub backBusqueda_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles backBusqueda.DoWork
@@ -398,6 +401,11 @@ Public Class frmReporteFacturas
     End Sub
 
     Private Sub backBusqueda_RunWorkerCompleted(ByVal sender As System.Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles backBusqueda.RunWorkerCompleted
+        If _Pendiente Then
+            _Pendiente = False
+            backBusqueda.RunWorkerAsync()
+            Return
+        End If
         Try
             ' When the search fails, DoWork leaves dtB with no rows.
             busqueda.Datos = dtB

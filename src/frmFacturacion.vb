@@ -297,6 +297,7 @@ Public Class frmFacturacion
             Next
         Catch ex As Exception
             MessageBox.Show("Erro al facturar: " & ex.Message)
+            e.Cancel = True
         End Try
     End Sub
 
@@ -305,7 +306,11 @@ Public Class frmFacturacion
     ''' ShowDialog in btnFacturar_Click return before the caller is told to clear and go back.
     ''' </summary>
     Private Sub BackgroundWorkerFacturaEnc_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorkerFacturaEnc.RunWorkerCompleted
-        frmWait.Cerrar()
+        If e.Cancelled Then
+            frmWait.DialogResult = Windows.Forms.DialogResult.Cancel
+        Else
+            frmWait.Cerrar()
+        End If
         RaiseEvent LimpiarCampos()
         RaiseEvent Regresar()
     End Sub

@@ -292,7 +292,7 @@ Public Class frmReporteFacturas
         Dim dt As DataTable
         Try
             ' The service's key (column 0) replaces the typed text and its name (column 1) fills
-            ' the read-only box. Lookup errors are ignored, so the typed value stays.
+            ' the read-only box. A lookup error is shown, and the typed value stays.
             dt = Tools.Tools.ConvertToDataTable(ws.ObtieneCliente(txtCliente.Text))
             If dt.Rows.Count = 0 Then
                 MessageBox.Show("El cliente no existe.")
@@ -304,7 +304,8 @@ Public Class frmReporteFacturas
                 txtGrpoFact.Text = 0
             End If
         Catch ex As Exception
-
+            txtClienteRo.Text = ""
+            MessageBox.Show("Error al consultar el cliente: " & ex.Message)
         End Try
 
     End Sub
@@ -330,7 +331,8 @@ Public Class frmReporteFacturas
                 txtClienteRo.Text = ""
             End If
         Catch ex As Exception
-
+            txtGpoFactRo.Text = ""
+            MessageBox.Show("Error al consultar el grupo: " & ex.Message)
         End Try
 
     End Sub

@@ -267,6 +267,9 @@ Public Class ReporteExtractorTests
             Assert.Equal("", UI.Ejecuta(Function() Txt(ex, "txtClienteRo").Text))
             Escribe(Txt(ex, "txtGpo"), "99")
             Assert.Equal("El grupo no existe.", UI.UltimoMensaje())
+            ' A name typed in the number box is not looked up.
+            Escribe(Txt(ex, "txtCliente"), "GARZA")
+            Assert.Equal("", UI.Ejecuta(Function() Txt(ex, "txtClienteRo").Text))
         Finally
             UI.Cierra(p)
         End Try
@@ -315,16 +318,21 @@ Public Class ReporteExtractorTests
                 IO.File.Delete(Descargas & "EMP010101AB1-A-" & f & ".zip")
             Next
             Dim bw = CType(UI.Campo(ex, "BackgroundWorker1"), ComponentModel.BackgroundWorker)
+            Dim descargaAlCancelar As Boolean = True
             Dim alGuardar As ComponentModel.ProgressChangedEventHandler =
                 Sub(s, e)
                     If e.ProgressPercentage = 2 Then
                         RemoveHandler bw.ProgressChanged, alGuardar
                         UI.Control(Of Button)(ex, "btnCancelar").PerformClick()
+                        ' Descargar stays off until the worker has stopped.
+                        descargaAlCancelar = UI.Control(Of Button)(ex, "btnDescarga").Enabled
                     End If
                 End Sub
             AddHandler bw.ProgressChanged, alGuardar
             rango(primero, ultimo)
             UI.Espera(Function() mensaje.Text = "Descarga cancelada por el usuario")
+            Assert.False(descargaAlCancelar)
+            Assert.True(UI.Ejecuta(Function() UI.Control(Of Button)(ex, "btnDescarga").Enabled))
             Assert.True(Enumerable.Range(primero, 100).Count(Function(f) IO.File.Exists(Descargas & "EMP010101AB1-A-" & f & ".zip")) < 100)
             Assert.Empty(UI.Errores)
         Finally

@@ -39,7 +39,7 @@ Public Class ctrCatGposMayores
         End Try
     End Sub
 
-    Private Sub dgvGruposMayores_CellClick(ByVal sender As System.Object, ByVal e As DataGridViewCellEventArgs) Handles dgvGruposMayores.CellContentClick
+    Private Sub dgvGruposMayores_CellContentClick(ByVal sender As System.Object, ByVal e As DataGridViewCellEventArgs) Handles dgvGruposMayores.CellContentClick
         Dim indiceFila As Integer = e.RowIndex
         Dim indiceColumna As Integer = e.ColumnIndex
         If indiceFila < 0 Then Exit Sub

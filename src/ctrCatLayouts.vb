@@ -30,7 +30,7 @@ Public Class ctrCatLayouts
         frmAL.Dispose()
     End Sub
 
-    Private Sub dgvLayouts_Click(sender As Object, e As DataGridViewCellEventArgs) Handles dgvLayouts.CellContentClick
+    Private Sub dgvLayouts_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgvLayouts.CellContentClick
         Dim columnIndex As Integer = e.ColumnIndex
         Dim rowIndex As Integer = e.RowIndex
         ' Header clicks arrive with row index -1.

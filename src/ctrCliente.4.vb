@@ -511,11 +511,11 @@ Partial Public Class ctrCliente
         End If
     End Sub
 
-    Private Sub RadioButton1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbFisica.CheckedChanged
+    Private Sub rbFisica_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbFisica.CheckedChanged
         If Me.rbFisica.Checked Then Diseno_Fisica()
     End Sub
 
-    Private Sub RadioButton2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbMoral.CheckedChanged
+    Private Sub rbMoral_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbMoral.CheckedChanged
         If Me.rbMoral.Checked Then Diseno_Moral()
     End Sub
 

@@ -253,10 +253,10 @@ Public Class ctrSaldos
     Private Sub txtTipo_LostFocus(sender As Object, e As EventArgs) Handles txtTipo.LostFocus
         lblDescTipo.Text = BuscaValor(2, txtTipo.Text)
     End Sub
-    Private Sub txtTipocta_GotFocus(sender As Object, e As EventArgs) Handles txtctaPoliza.GotFocus
+    Private Sub txtctaPoliza_GotFocus(sender As Object, e As EventArgs) Handles txtctaPoliza.GotFocus
         PintaAyuda(3)
     End Sub
-    Private Sub txtTipocta_KeyDown(sender As Object, e As KeyEventArgs) Handles txtctaPoliza.KeyDown
+    Private Sub txtctaPoliza_KeyDown(sender As Object, e As KeyEventArgs) Handles txtctaPoliza.KeyDown
         If e.KeyData = Keys.Enter Then
             ' txtctaPoliza has no digit filter. Text that is not a whole number fails the Integer
             ' conversion of Valor before BuscaValor runs, and that failure is ignored here.
@@ -269,7 +269,7 @@ Public Class ctrSaldos
         End If
     End Sub
 
-    Private Sub txtTipocta_LostFocus(sender As Object, e As EventArgs) Handles txtctaPoliza.LostFocus
+    Private Sub txtctaPoliza_LostFocus(sender As Object, e As EventArgs) Handles txtctaPoliza.LostFocus
         Try
             lblctaPoliza.Text = BuscaValor(3, txtctaPoliza.Text)
         Catch ex As Exception

@@ -12,7 +12,7 @@ Public Class frmExtractor
     Dim minuto As Integer = 0
     Dim segundo As Integer = 0
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub frmExtractor_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         wsFact1.Url = My.Settings.LorsaNix_wsFactura_wsFactura
         cboLetraFolio.Items.Add("A")
         cboLetraFolio.Items.Add("B")
@@ -28,7 +28,7 @@ Public Class frmExtractor
         txtGpo.DataBindings.Add("Text", Param, "intGrupoFact")
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDescarga.Click
+    Private Sub btnDescarga_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDescarga.Click
         Dim timeI As New TimeSpan(0, 0, 0)
         Dim timeF As New TimeSpan(23, 59, 59)
         ' The end date is pushed to 23:59:59 so the whole last day is included, e.g. a range of 5

@@ -165,7 +165,7 @@ Partial Public Class frmPrincipal
     ''' thread before RunWorkerAsync, and writes only dtB; the search form is touched only in
     ''' RunWorkerCompleted.
     ''' </summary>
-    Private Sub BackgroundWorker1_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles backBusqueda.DoWork
+    Private Sub backBusqueda_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles backBusqueda.DoWork
         ' dtB is reset before the service call. If the call throws, the completed handler hands
         ' over an empty table instead of the previous search results.
         dtB = New DataTable
@@ -179,7 +179,7 @@ Partial Public Class frmPrincipal
     ''' <summary>
     ''' Runs on the UI thread, so the search form can be updated here.
     ''' </summary>
-    Private Sub BackgroundWorker1_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles backBusqueda.RunWorkerCompleted
+    Private Sub backBusqueda_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles backBusqueda.RunWorkerCompleted
         If _Pendiente Then
             _Pendiente = False
             backBusqueda.RunWorkerAsync()

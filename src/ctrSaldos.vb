@@ -245,13 +245,13 @@ Public Class ctrSaldos
     End Sub
     Private Sub txtTipo_KeyDown(sender As Object, e As KeyEventArgs) Handles txtTipo.KeyDown
         If e.KeyData = Keys.Enter Then
-            lblDescTipo.Text = BuscaValor(2, txtTipo.Text)
+            lblDescTipo.Text = BuscaValor(2, Val(txtTipo.Text))
             txtctaPoliza.Focus()
         End If
     End Sub
 
     Private Sub txtTipo_LostFocus(sender As Object, e As EventArgs) Handles txtTipo.LostFocus
-        lblDescTipo.Text = BuscaValor(2, txtTipo.Text)
+        lblDescTipo.Text = BuscaValor(2, Val(txtTipo.Text))
     End Sub
     Private Sub txtctaPoliza_GotFocus(sender As Object, e As EventArgs) Handles txtctaPoliza.GotFocus
         PintaAyuda(3)
@@ -282,13 +282,13 @@ Public Class ctrSaldos
     End Sub
     Private Sub txtbanco_KeyDown(sender As Object, e As KeyEventArgs) Handles txtBanco.KeyDown
         If e.KeyData = Keys.Enter Then
-            lblNomBanco.Text = BuscaValor(0, txtBanco.Text)
+            lblNomBanco.Text = BuscaValor(0, Val(txtBanco.Text))
             txtBancoDep.Focus()
         End If
     End Sub
 
     Private Sub txtBanco_LostFocus(sender As Object, e As EventArgs) Handles txtBanco.LostFocus
-        lblNomBanco.Text = BuscaValor(0, txtBanco.Text)
+        lblNomBanco.Text = BuscaValor(0, Val(txtBanco.Text))
     End Sub
 
     Private Sub txtbancodep_GotFocus(sender As Object, e As EventArgs) Handles txtBancoDep.GotFocus
@@ -296,12 +296,12 @@ Public Class ctrSaldos
     End Sub
     Private Sub txtbancodep_KeyDown(sender As Object, e As KeyEventArgs) Handles txtBancoDep.KeyDown
         If e.KeyData = Keys.Enter Then
-            lblNomBancoDep.Text = BuscaValor(1, txtBancoDep.Text)
+            lblNomBancoDep.Text = BuscaValor(1, Val(txtBancoDep.Text))
             dtFecha.Focus()
         End If
     End Sub
     Private Sub txtBancoDep_LostFocus(sender As Object, e As EventArgs) Handles txtBancoDep.LostFocus
-        lblNomBancoDep.Text = BuscaValor(1, txtBancoDep.Text)
+        lblNomBancoDep.Text = BuscaValor(1, Val(txtBancoDep.Text))
         ListBox1.Items.Clear()
     End Sub
     Private Sub dtFecha_KeyDown(sender As Object, e As KeyEventArgs) Handles dtFecha.KeyDown
@@ -464,6 +464,12 @@ Public Class ctrSaldos
             RaiseEvent Mensaje("No tiene ninguna partida agregada, por favor agregue al menos 1")
             Exit Sub
         End If
+        ' A code emptied or changed to an unknown one after the rows were added blanks its label. The
+        ' codes are converted and split below, the account after the invoices are written.
+        If lblNomBanco.Text = "" Or lblNomBancoDep.Text = "" Or lblDescTipo.Text = "" Or lblctaPoliza.Text = "" Then
+            RaiseEvent Mensaje("Seleccione un banco, un banco depósito, un tipo de pago y un tipo de cuenta para poliza")
+            Exit Sub
+        End If
     
         ' All payment fields are shared by every row. Each grid row produces one invoice, and
         ' Lista collects the invoice numbers returned by the service.
@@ -592,12 +598,11 @@ Public Class ctrSaldos
         End If
 
 
-        ' Comienza clears the grid and fetches a new folio.
+        ClaveDocumento = ""
+        ' Comienza clears the grid, fetches a new folio and sets the next batch's document key.
         Comienza()
 
         RaiseEvent Nuevo_Inicio()
-
-        ClaveDocumento = ""
 
     End Sub
   

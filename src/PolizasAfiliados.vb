@@ -47,7 +47,7 @@ Public Class PolizasAfiliados
         Validador.Validar_al_Final = False
         ' Option Strict is off, so the text is compared to 0 as a number. A line with zero in both
         ' Debe and Haber is rejected, as is any validator error.
-        If Me.Validador.HayErrores Or (Me.txtDebe.Text = 0 And Me.txtHaber.Text = 0) Then
+        If Me.Validador.HayErrores OrElse (Me.txtDebe.Text = 0 And Me.txtHaber.Text = 0) Then
             RaiseEvent Mensaje("No puede agregar estos valores en debe o haber")
             Return False
         Else
@@ -465,7 +465,7 @@ Public Class PolizasAfiliados
             Buscar("Resultado", "Resultado", aux)
             Me.txtReferencia.Focus()
         ElseIf e.KeyData = Keys.Enter Then
-            ObtieneCuenta(Me.txtTipoCuentaNum.Text)
+            ObtieneCuenta(Val(Me.txtTipoCuentaNum.Text))
             If Cuenta = "" Then
                 MsgBox("Ingrese una clave válida")
             Else
@@ -544,17 +544,18 @@ Public Class PolizasAfiliados
 
 
     ''' <summary>
-    ''' Entering a Debe amount resets Haber to 0.
+    ''' Entering a Debe amount resets Haber to 0. A zero or empty amount leaves it, so the reset of
+    ''' one box does not clear the other in turn.
     ''' </summary>
     Private Sub txtDebe_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtDebe.TextChanged
-        Me.txtHaber.Text = 0
+        If Val(Me.txtDebe.Text) <> 0 Then Me.txtHaber.Text = 0
 
     End Sub
 
     ''' <summary>
-    ''' Entering a Haber amount resets Debe to 0.
+    ''' Entering a Haber amount resets Debe to 0, as above.
     ''' </summary>
     Private Sub txtHaber_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtHaber.TextChanged
-        Me.txtDebe.Text = 0
+        If Val(Me.txtHaber.Text) <> 0 Then Me.txtDebe.Text = 0
     End Sub
 End Class

@@ -22,7 +22,7 @@ Public Class GridPaginado
         Set(ByVal value As DataTable)
             If value IsNot Nothing Then
                 _Paginas = New List(Of DataView)
-                _DatosAPaginar = value
+                _DatosAPaginar = value.Copy()
                 _DatosOriginal = _DatosAPaginar.Copy()
                 ' Set NumeroRegistrosXPagina first. This is the index of the last page, so 151
                 ' rows at 20 give 7: pages 0 to 7, the last with 11 rows. A zero size throws
@@ -30,8 +30,7 @@ Public Class GridPaginado
                 Dim npaginas As Integer = (_DatosAPaginar.Rows.Count - 1) \ NumeroRegistrosXPagina
                 _TotalPaginas = npaginas
 
-                ' Adds the column to the caller's own table. Assigning a table that already has
-                ' idPaginacion throws DuplicateNameException.
+                ' Adds the column to a copy, so the caller's table can be assigned again.
                 _DatosAPaginar.Columns.Add("idPaginacion")
                 Dim id As Integer = 1
                 For Each dataRow As DataRow In _DatosAPaginar.Rows

@@ -366,6 +366,14 @@ Public Class ReporteExtractorTests
             Next
             Assert.Equal(151, total)
             Assert.Equal("Prueba150", UI.Ejecuta(Function() CStr(grid.Rows(grid.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow) - 1).Cells(0).Value)))
+            ' The same table assigned again, to refresh the grid, is paged again and kept as given.
+            Dim tabla = UI.Ejecuta(Function() grid.DatosAPaginar)
+            UI.Ejecuta(Sub()
+                           grid.DatosAPaginar = tabla
+                           grid.DatosAPaginar = tabla
+                       End Sub)
+            Assert.Equal(5, tabla.Columns.Count)
+            Assert.Equal(7, UI.Ejecuta(Function() grid.Paginas))
         Finally
             UI.Cierra(frm)
         End Try

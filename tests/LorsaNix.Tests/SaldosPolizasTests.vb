@@ -232,6 +232,33 @@ Public Class SaldosPolizasTests
             Assert.Contains("content-disposition: attachment", eml.ToLower())
             Assert.Matches("ReciboSaldo_501_\d{14}\.pdf", eml)
             Assert.Empty(Directory.GetFiles(AppDomain.CurrentDomain.BaseDirectory, "ReciboSaldo_*.pdf"))
+            ' A second batch saved on the same screen gets a document key of its own.
+            Linea(s, "501", "5000", ref & "c", "105")
+            UI.Responde(DialogResult.OK, DialogResult.No, DialogResult.No)
+            Boton(frm, "Guardar")
+            Assert.NotEqual("", CType(s, ctrSaldos).ws.ObtieneClaveDocumento("A", folio + 2))
+        Finally
+            UI.Cierra(frm)
+        End Try
+    End Sub
+
+    ''' <summary>Codes emptied or changed to unknown ones after a line is added: the lookups blank the name and F9 saves nothing.</summary>
+    <Fact>
+    Public Sub S8_CodigosCambiadosDespuesDeAgregar()
+        Dim frm = UI.Principal()
+        Try
+            Dim s = CType(UI.Campo(frm, "Saldos"), Control)
+            Dim folio = Texto(s, "lblFolio")
+            Linea(s, "501", "5000", "S8-" & Now.Ticks, "100")
+            Escribe(T(Of TextBox)(s, "txtBanco"), "", Keys.None)
+            UI.Ejecuta(Sub() GetType(Control).GetMethod("OnLostFocus", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(UI.Control(Of TextBox)(s, "txtBanco"), {EventArgs.Empty}))
+            Assert.Equal("", Texto(s, "lblNomBanco"))
+            Escribe(T(Of TextBox)(s, "txtBanco"), "1")
+            Escribe(T(Of TextBox)(s, "txtctaPoliza"), "99")
+            Tecla(T(Of TextBox)(s, "txtClave"), Keys.F9)
+            Assert.Equal("Seleccione un banco, un banco depósito, un tipo de pago y un tipo de cuenta para poliza", Msg(frm))
+            Assert.Equal(1, Filas(T(Of DataGridView)(s, "dgResumen")))
+            Assert.Equal(folio, Texto(s, "lblFolio"))
         Finally
             UI.Cierra(frm)
         End Try
@@ -327,6 +354,28 @@ Public Class SaldosPolizasTests
             Assert.Equal("Cancelar,Previa,Imprimir", Botones(frm))
             Assert.Equal(4, Filas(dgv))
             Assert.Equal(CDec(haber), Num(p, "txtTotalDebe"))
+            Assert.Empty(UI.Errores)
+        Finally
+            UI.Cierra(frm)
+        End Try
+    End Sub
+
+    ''' <summary>Line capture: Enter on an empty key, an amount typed in Debe while Haber holds one, Agregar with Debe empty.</summary>
+    <Fact>
+    Public Sub A6_CapturaDeLaLinea()
+        Dim frm = UI.Principal()
+        Try
+            Dim p = AbrePoliza(frm, 9, "1-I")
+            UI.Limpia()
+            Escribe(T(Of TextBox)(p, "txtTipoCuentaNum"), "")
+            Assert.Equal("Ingrese una clave válida", UI.UltimoMensaje())
+            Escribe(T(Of TextBox)(p, "txtTipoCuentaNum"), "60")
+            Escribe(T(Of TextBox)(p, "txtHaber"), "500", Keys.None)
+            Escribe(T(Of TextBox)(p, "txtDebe"), "3", Keys.None)
+            Assert.Equal({"3", "0"}, {Texto(p, "txtDebe"), Texto(p, "txtHaber")})
+            Escribe(T(Of TextBox)(p, "txtDebe"), "", Keys.None)
+            UI.Ejecuta(Sub() UI.Control(Of Button)(p, "btnAgregar").PerformClick())
+            Assert.Equal("No puede agregar estos valores en debe o haber", Msg(frm))
             Assert.Empty(UI.Errores)
         Finally
             UI.Cierra(frm)

@@ -608,6 +608,12 @@ Public Class ctrSaldos
   
     Private Sub Agregar()
         
+        ' The amount goes into the sums below before Validaciones runs, so text that is not a
+        ' number stops here.
+        If Not IsNumeric(txtMonto.Text) Then
+            RaiseEvent Mensaje("Ingrese un monto válido")
+            Exit Sub
+        End If
         ' Uses the number of the last client loaded, not whatever txtClave holds now.
         Dim Cliente As String = ClaveClienteValida
         Dim Nombre As String = txtnombre.Text

@@ -180,6 +180,8 @@ Public Class SaldosPolizasTests
             Assert.Equal("Seleccione un tipo de pago", Msg(frm))
             Linea(s, "501", "3000", ref, "1160", Sub() Escribe(T(Of TextBox)(s, "txtCuenta"), "12", Keys.None))
             Assert.Equal("Ingrese un número de cuenta de por lo menos 4 dígitos", Msg(frm))
+            Linea(s, "501", "3000", ref, "")
+            Assert.Equal("Ingrese un monto válido", Msg(frm))
             Assert.Equal(0, Filas(dg))
             Linea(s, "501", "3000", ref, "1160")
             Assert.Equal(1, Filas(dg))
